@@ -218,7 +218,7 @@ Partial Public Class HDP02DataSet
     ''' </summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         ' The string indexer of the Tables collection returns Nothing when no table has this name,
         ' and CType of Nothing stays Nothing. A table that exists under this name but is not an
         ' AlanDallarDataTable makes CType throw InvalidCastException instead. The same rule holds

@@ -1,0 +1,3 @@
+Public Class Form27
+
+End Class

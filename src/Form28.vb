@@ -1,0 +1,3 @@
+Public Class Form28
+
+End Class

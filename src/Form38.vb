@@ -1,0 +1,3 @@
+Public Class Form38
+
+End Class

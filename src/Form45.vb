@@ -1,0 +1,3 @@
+Public Class Form45
+
+End Class

@@ -1,0 +1,53 @@
+' Stands in for System.Data.OleDb.OleDbParameter, OleDbParameterCollection and OleDbType with the Jet provider.
+' A parameter keeps its value and the row column it is filled from when a data adapter updates.
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbParameter
+
+        Public Property Value As Object
+        Friend ReadOnly SourceColumn As String
+        Friend ReadOnly SourceVersion As DataRowVersion
+        Friend ReadOnly SourceColumnNullMapping As Boolean
+
+        ' Name, type, size, direction, precision and scale do not change how SQLite binds the value.
+        Public Sub New(parameterName As String, dbType As OleDbType, size As Integer, direction As ParameterDirection, precision As Byte, scale As Byte,
+                       sourceColumn As String, sourceVersion As DataRowVersion, sourceColumnNullMapping As Boolean, value As Object)
+            Me.SourceColumn = sourceColumn
+            Me.SourceVersion = sourceVersion
+            Me.SourceColumnNullMapping = sourceColumnNullMapping
+            Me.Value = value
+        End Sub
+
+    End Class
+
+    Public Class OleDbParameterCollection
+        Inherits ObjectModel.Collection(Of OleDbParameter)
+
+        Public Shadows Function Add(value As OleDbParameter) As OleDbParameter
+            MyBase.Add(value)
+            Return value
+        End Function
+
+    End Class
+
+    ' The types of Access table columns.
+    Public Enum OleDbType
+        SmallInt = 2
+        [Integer] = 3
+        [Single] = 4
+        [Double] = 5
+        Currency = 6
+        [Date] = 7
+        [Boolean] = 11
+        UnsignedTinyInt = 17
+        Guid = 72
+        Binary = 128
+        WChar = 130
+        Numeric = 131
+        VarWChar = 202
+        LongVarWChar = 203
+        VarBinary = 204
+        LongVarBinary = 205
+    End Enum
+
+End Namespace
