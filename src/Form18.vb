@@ -203,4 +203,42 @@ Partial Public Class Form18
     End Sub
 
 
+    ''' <summary>
+    ''' This searches the bound class grid: the code is in column 0 and the name in column 1. An
+    ''' unknown code gives "".
+    ''' </summary>
+    Public Function sinif_adi_bul(ByVal sinifid As String)
+        Dim geridonecekadi As String = ""
+        If TABLO_SINIFDataGridView.Rows.Count > 0 Then
+            For IC As Integer = 0 To TABLO_SINIFDataGridView.Rows.Count - 1
+                If TABLO_SINIFDataGridView.Rows(IC).Cells(0).Value = sinifid Then
+                    geridonecekadi = TABLO_SINIFDataGridView.Rows(IC).Cells(1).Value
+                    Exit For
+                End If
+            Next
+        End If
+
+        Return geridonecekadi
+    End Function
+
+    ''' <summary>
+    ''' The lesson name (column 1) and HDS (column 3) are returned through fields rather than the
+    ''' return value. Both are reset first, so a miss never keeps the previous lesson's values.
+    ''' </summary>
+    Public Function ders_ad_hds_bul(ByVal dersid As String)
+        bulunan_ders_adi = ""
+        bulunan_ders_hds = ""
+        If TABLO_DERSDataGridView.Rows.Count > 0 Then
+            For IC As Integer = 0 To TABLO_DERSDataGridView.Rows.Count - 1
+                If TABLO_DERSDataGridView.Rows(IC).Cells(0).Value = dersid Then
+                    bulunan_ders_adi = TABLO_DERSDataGridView.Rows(IC).Cells(1).Value
+                    bulunan_ders_hds = TABLO_DERSDataGridView.Rows(IC).Cells(3).Value
+                    Exit For
+                End If
+            Next
+        End If
+
+        Return 1
+    End Function
+
 End Class

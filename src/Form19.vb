@@ -127,4 +127,27 @@ Partial Public Class Form19
             MyBase.Dispose(disposing)
         End Try
     End Sub
+    Public Function ogretmenadi(ByVal ogretmenid As String)
+        Dim geridonecekadi As String = ""
+        For IC As Integer = 0 To TABLO_OGRETMENDataGridView.Rows.Count - 1
+            If TABLO_OGRETMENDataGridView.Rows(IC).Cells(0).Value = ogretmenid Then
+                geridonecekadi = TABLO_OGRETMENDataGridView.Rows(IC).Cells(1).Value
+                Exit For
+            End If
+        Next
+        Return geridonecekadi
+    End Function
+
+    Public Function ders_ad_hds_bul(ByVal dersid As String)
+        bulunan_ders_adi = ""
+        bulunan_ders_hds = ""
+        For IC As Integer = 0 To TABLO_DERSDataGridView.Rows.Count - 1
+            If TABLO_DERSDataGridView.Rows(IC).Cells(0).Value = dersid Then
+                bulunan_ders_adi = TABLO_DERSDataGridView.Rows(IC).Cells(1).Value
+                bulunan_ders_hds = TABLO_DERSDataGridView.Rows(IC).Cells(3).Value
+                Exit For
+            End If
+        Next
+        Return 1
+    End Function
 End Class

@@ -261,6 +261,7 @@ Public Class Form6
 
         ' The seven rows must exist before anything reads or paints TABLO, and
         ' tablo_acik_kapali_bul expects exactly rows 0 to 6.
+        TABLO.Rows.Clear()   ' Load runs again on each ShowDialog of the same form
         TABLO.Rows.Add(7)
         For index As Integer = 0 To 6
             ' A height of 30 keeps each row level with its day label, since the labels are spaced
