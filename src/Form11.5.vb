@@ -195,9 +195,10 @@ Partial Public Class Form11
         Return 1
     End Function
 
+    ' The second press of a double-click starts no drag, so the grids' double-click handlers still run.
     Private Sub DataGridView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDown
         Dim rowindex As Integer
-        If e.Button = MouseButtons.Left Then
+        If e.Button = MouseButtons.Left And e.Clicks = 1 Then
             rowindex = DataGridView1.HitTest(e.X, e.Y).RowIndex
             ' A drop only acts when DragOver has set this back to True. Clearing it here means a
             ' click without dragging over a grid triggers nothing.
@@ -217,7 +218,7 @@ Partial Public Class Form11
     End Sub
     Private Sub DataGridView2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView2.MouseDown
         Dim rowindex As Integer
-        If e.Button = MouseButtons.Left Then
+        If e.Button = MouseButtons.Left And e.Clicks = 1 Then
             rowindex = DataGridView2.HitTest(e.X, e.Y).RowIndex
             surukleme = False
             If rowindex > -1 Then
@@ -362,7 +363,7 @@ Partial Public Class Form11
         Next
         BeklePanel.Visible = False
 
-        If DataGridView4.Rows.Count > 0 Then
+        If Form12.DataGridView3.Rows.Count > 0 Then
             ' Columns 0 and 1 hold the TABLO_SOD id and the filled-slot count. They are hidden
             ' from view but stay in the rows.
             Form12.DataGridView3.Columns(0).Visible = False

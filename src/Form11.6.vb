@@ -79,6 +79,9 @@ Partial Public Class Form11
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim i, j As Integer
         If DataGridView4.Rows.Count > 0 Then
+            ' SelectionChanged is held off while the list is refilled (a cleared list has no current row, an added row
+            ' may not hold its cells yet); then the class of the current row is loaded.
+            islemyap = False
             DataGridView3.Rows.Clear()
             i = 0
             While i <= DataGridView4.Rows.Count - 1
@@ -88,6 +91,8 @@ Partial Public Class Form11
                 End If
                 i = i + 1
             End While
+            islemyap = True
+            If DataGridView3.CurrentRow IsNot Nothing Then sinif_sec()
         End If
         Label8.Text = "Sınıf Sayısı: " & DataGridView3.Rows.Count
     End Sub

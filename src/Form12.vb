@@ -49,7 +49,7 @@ Public Class Form12
         ' Arguments follow column order; every slot must hold an integer or CInt throws.
         Form11.TABLO_SODTableAdapter.sinif_guncelle(CInt(sinif1), CInt(sinif10), CInt(sinif9), CInt(sinif8), CInt(sinif7), CInt(sinif6), CInt(sinif5), CInt(sinif4), CInt(sinif3), CInt(sinif2), CInt(sinifsayisi), DataGridView3.Rows(satir).Cells(0).Value)
         Form11.sinif_sec()
-        Dispose()
+        Close()
     End Sub
 
     Private Sub Form12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -169,10 +169,11 @@ Devam:
     End Function
 
     ''' <summary>
-    ''' On a left press over a row, starts a drag whose data is the row index.
+    ''' On a left press over a row, starts a drag whose data is the row index. The second press of a double-click
+    ''' starts none, so the grid's double-click still arrives.
     ''' </summary>
     Private Sub DataGridView1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDown
-        If e.Button = Windows.Forms.MouseButtons.Left Then
+        If e.Button = Windows.Forms.MouseButtons.Left And e.Clicks = 1 Then
             ' HitTest gives -1 for headers and empty space, so no drag starts there.
             Dim satir As Integer = DataGridView1.HitTest(e.X, e.Y).RowIndex
             ' Cleared on every press. Only DragOver sets it, so a click with no drag never counts
@@ -191,7 +192,7 @@ Devam:
     End Sub
 
     Private Sub DataGridView2_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridView2.MouseDown
-        If e.Button = Windows.Forms.MouseButtons.Left Then
+        If e.Button = Windows.Forms.MouseButtons.Left And e.Clicks = 1 Then
             Dim satir As Integer = DataGridView2.HitTest(e.X, e.Y).RowIndex
             surukleme = False
             If satir > -1 Then
@@ -285,8 +286,8 @@ Devam:
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        ' Disposing closes the form.
-        Me.Dispose()
+        ' Closing ends the dialog (a disposed dialog leaves the main menu disabled under Mono).
+        Me.Close()
     End Sub
 
 
@@ -320,6 +321,8 @@ Devam:
     ''' </summary>
     Private Sub TextBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox2.TextChanged
         If DataGridView5.Rows.Count > 0 Then
+            ' As in Form11's class filter: no selection change while refilling, then the current row's teacher.
+            islemyap = False
             DataGridView3.Rows.Clear()
             For i = 0 To DataGridView5.Rows.Count - 1
 
@@ -327,6 +330,8 @@ Devam:
                     DataGridView3.Rows.Add(DataGridView5.Rows(i).Cells(0).Value, DataGridView5.Rows(i).Cells(1).Value, DataGridView5.Rows(i).Cells(2).Value)
                 End If
             Next
+            islemyap = True
+            If DataGridView3.CurrentRow IsNot Nothing Then ogretmen_sec()
         End If
         Label8.Text = "Öğretmen Sayısı: " & CStr(DataGridView3.Rows.Count)
     End Sub

@@ -3,6 +3,65 @@ Partial Public Class Form16
 
     Dim LogoSonuc As DialogResult
 
+    Private Sub Form16_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.TABLO_OGRETMENTableAdapter.Fill(Me.PeryodDataSet.TABLO_OGRETMEN)
+        Me.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.OGRETMEN_HAFTALIK_DERS_PROGRAMI)
+        Me.TABLO_SINIFTableAdapter.Fill(Me.PeryodDataSet.TABLO_SINIF)
+        Me.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.SINIF_HAFTALIK_DERS_PROGRAMI)
+        Me.TABLO_DERSTableAdapter.Fill(Me.PeryodDataSet.TABLO_DERS)
+        Label68.Text = Form1.Label68.Text
+        Call Lisans_Ekrani_Kapat()
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        If lisans_ekrani_kapama = "E" Then
+            Call Lisans_Ekrani_Kapat()
+        Else
+            End
+        End If
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+
+        If My.Computer.Network.IsAvailable = False Then
+            MsgBox("          Bilgisayarınızda İnternet Bağlantısı Yok. Programın Calıştırılıp Lisans Kontrolunuzun Yapılabilmesi İçin Bilgisayarınızda İnternet Bağlantısı Bulunmalıdır. Lütfen İnternet Bağlantınızı Sağlayıp Programı Tekrar Calıştırınız.", MsgBoxStyle.OkOnly, "İnternet Bağlantısı Yok")
+            Exit Sub
+        End If
+
+        If Baglan() = False Then : Exit Sub : End If
+
+        If TABLO_OGRETMENDataGridView.Rows.Count = 0 Then
+            MsgBox("          Henüz Programa Kayıtlı Hiçbir Öğretmeniniz Yoktur.", MsgBoxStyle.OkOnly, "UYARI")
+            Exit Sub
+        End If
+
+        Form9.ShowDialog()
+
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+
+        If My.Computer.Network.IsAvailable = False Then
+            MsgBox("          Bilgisayarınızda İnternet Bağlantısı Yok. Programın Calıştırılıp Lisans Kontrolunuzun Yapılabilmesi İçin Bilgisayarınızda İnternet Bağlantısı Bulunmalıdır. Lütfen İnternet Bağlantınızı Sağlayıp Programı Tekrar Calıştırınız.", MsgBoxStyle.OkOnly, "İnternet Bağlantısı Yok")
+            Exit Sub
+        End If
+
+        If Baglan() = False Then : Exit Sub : End If
+
+        If TABLO_OGRETMENDataGridView.Rows.Count = 0 Then
+            MsgBox("          Henüz Programa Kayıtlı Hiçbir Öğretmeniniz Yoktur.", MsgBoxStyle.OkOnly, "UYARI")
+            Exit Sub
+        End If
+
+        If TABLO_DERSDataGridView.Rows.Count = 0 Then
+            MsgBox("          Henüz Programa Kayıtlı Hiçbir Dersiniz Yoktur.", MsgBoxStyle.OkOnly, "UYARI")
+            Exit Sub
+        End If
+
+        Form18.ShowDialog()
+
+    End Sub
+
     Friend WithEvents SINIF_HAFTALIK_DERS_PROGRAMIDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents TABLO_DERSDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
@@ -179,13 +238,11 @@ Partial Public Class Form16
 
         Catch ex As Exception
 
-            ' A failed copy still opens Form28.
-            Form28.ShowDialog()
         End Try
         Form28.ShowDialog()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         openFD.InitialDirectory = Environment.CurrentDirectory
         openFD.Title = "Logonuzu Seçiniz"
@@ -216,13 +273,13 @@ Partial Public Class Form16
 
     End Sub
 
-    Private Sub Label61_Click(sender As Object, e As EventArgs)
+    Private Sub Label61_Click(sender As Object, e As EventArgs) Handles Label61.Click
 
         MsgBox("Okul Kodu, okulunuza verilmiş olan ve sizin okulunuzu temsil eden koddur. Her okulun kendine ait bir okul kodu bulunmaktadir. Bu kodu, bağlı oldugunuz Milli Egitim Müdürlüklerinden öğrenebilirsiniz.", MsgBoxStyle.OkOnly, "BILGILENDIRME")
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         ' Navigate returns before the page has loaded. BEKLE runs between it and Me.Dispose, which
         ' closes this form for good.
@@ -236,7 +293,7 @@ Partial Public Class Form16
     ''' The licence data is read from the page already loaded in WebBrowser1. The network and Baglan
     ''' checks come first so that this page is current.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("          Bilgisayarınızda İnternet Bağlantısı Yok. Programın Calıştırılıp Lisans Kontrolunuzun Yapılabilmesi İçin Bilgisayarınızda İnternet Bağlantısı Bulunmalıdır. Lütfen İnternet Bağlantınızı Sağlayıp Programı Tekrar Calıştırınız.", MsgBoxStyle.OkOnly, "İnternet Bağlantısı Yok")

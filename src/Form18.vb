@@ -13,6 +13,55 @@ Partial Public Class Form18
     Friend WithEvents TABLO_SODTableAdapter As Global.Kasif.peryodDataSetTableAdapters.TABLO_SODTableAdapter
     Friend WithEvents TABLO_SODDataGridView As System.Windows.Forms.DataGridView
 
+    Private Sub Form18_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.TABLO_OGRETMENTableAdapter.Fill(Me.PeryodDataSet.TABLO_OGRETMEN)
+        Me.TABLO_DERSTableAdapter.Fill(Me.PeryodDataSet.TABLO_DERS)
+        Me.TABLO_SINIFTableAdapter.Fill(Me.PeryodDataSet.TABLO_SINIF)
+        Me.TABLO_OGRETMENDataGridView.Sort(Me.TABLO_OGRETMENDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
+        BeklePanel.Visible = False
+    End Sub
+
+    ' Her baskı (önizleme, yazdırma, sayfa ayarı sonrası) ilk öğretmenden başlar.
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As PrintEventArgs) Handles PrintDocument1.BeginPrint
+        SiraTut = 0
+        SayfaNo = 1
+    End Sub
+
+    Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
+        ' Mono's PrintPreviewControl leaves its preview controller on the document: print through the standard one.
+        PrintDocument1.PrintController = New StandardPrintController()
+        PrintDocument1.Print()
+    End Sub
+
+    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then Label11_Click(sender, e)
+    End Sub
+
+    Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
+        If PageSetupDialog1.ShowDialog() = DialogResult.OK Then PrintPreviewControl1.InvalidatePreview()
+    End Sub
+
+    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
+        Me.Close()
+    End Sub
+
+    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
+        PrintPreviewControl1.Zoom = TrackBar1.Value / 100
+        Label8.Text = "Zoom : %" & TrackBar1.Value
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
+    End Sub
+
+    Private Sub Label_MouseEnter(sender As Object, e As EventArgs) Handles Label1.MouseEnter, Label7.MouseEnter, Label11.MouseEnter, Label12.MouseEnter, Label13.MouseEnter
+        sender.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave, Label7.MouseLeave, Label11.MouseLeave, Label12.MouseLeave, Label13.MouseLeave
+        sender.BackColor = Color.FromArgb(242, 242, 242)
+    End Sub
+
     ''' <summary>
     ''' Prints one teacher per page, taking the row at SiraTut from TABLO_OGRETMENDataGridView.
     ''' </summary>

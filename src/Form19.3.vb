@@ -1,7 +1,7 @@
 Partial Public Class Form19
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         If DataGridView2.Rows.Count = 0 Then
             Exit Sub
         End If

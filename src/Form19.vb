@@ -144,10 +144,84 @@ Partial Public Class Form19
         For IC As Integer = 0 To TABLO_DERSDataGridView.Rows.Count - 1
             If TABLO_DERSDataGridView.Rows(IC).Cells(0).Value = dersid Then
                 bulunan_ders_adi = TABLO_DERSDataGridView.Rows(IC).Cells(1).Value
-                bulunan_ders_hds = TABLO_DERSDataGridView.Rows(IC).Cells(3).Value
+                bulunan_ders_hds = TABLO_DERSDataGridView.Rows(IC).Cells(2).Value
                 Exit For
             End If
         Next
         Return 1
     End Function
+
+    Private Sub Form19_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.TABLO_SINIFTableAdapter.Fill(Me.PeryodDataSet.TABLO_SINIF)
+        Me.TABLO_DERSTableAdapter.Fill(Me.PeryodDataSet.TABLO_DERS)
+        Me.TABLO_OGRETMENTableAdapter.Fill(Me.PeryodDataSet.TABLO_OGRETMEN)
+        DataGridView2.Rows.Clear()
+        For i = 0 To TABLO_SINIFDataGridView.Rows.Count - 1
+            ' Sınıf adının rakamları ("10-B" için "10") sıralama anahtarıdır.
+            Dim num As String = ""
+            For Each chr As Char In Trim(TABLO_SINIFDataGridView.Rows(i).Cells(1).Value).ToCharArray()
+                If Char.IsDigit(chr) Then num = num + chr
+            Next
+            Me.DataGridView2.Rows.Add(TABLO_SINIFDataGridView.Rows(i).Cells(0).Value, TABLO_SINIFDataGridView.Rows(i).Cells(1).Value, num)
+        Next
+        Me.DataGridView2.Sort(Me.DataGridView2.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
+        BeklePanel.Visible = False
+    End Sub
+
+    ' Sınıf adları önce sayısına, sayı eşitse kalan yazısına göre sıralanır: 9-A, 9-B, 10-A.
+    Private Sub DataGridView2_SortCompare(sender As Object, e As DataGridViewSortCompareEventArgs) Handles DataGridView2.SortCompare
+        Dim no(1) As Integer, adi(1) As String
+        Dim deger() As Object = {e.CellValue1, e.CellValue2}
+        For k = 0 To 1
+            Dim num As String = ""
+            adi(k) = ""
+            For Each chr As Char In deger(k).ToString().ToCharArray()
+                If Char.IsDigit(chr) Then num = num + chr Else adi(k) = adi(k) + chr
+            Next
+            If num <> "" Then no(k) = CInt(num)
+        Next
+        If no(0) = no(1) Then e.SortResult = System.String.Compare(adi(0), adi(1)) Else e.SortResult = If(no(0) > no(1), 1, -1)
+        e.Handled = True
+    End Sub
+
+    ' Her baskı (önizleme, yazdırma, sayfa ayarı sonrası) ilk sınıftan başlar.
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As PrintEventArgs) Handles PrintDocument1.BeginPrint
+        SiraTut = 0
+        SayfaNo = 1
+    End Sub
+
+    Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
+        ' Mono's PrintPreviewControl leaves its preview controller on the document: print through the standard one.
+        PrintDocument1.PrintController = New StandardPrintController()
+        PrintDocument1.Print()
+    End Sub
+
+    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then Label11_Click(sender, e)
+    End Sub
+
+    Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
+        If PageSetupDialog1.ShowDialog() = DialogResult.OK Then PrintPreviewControl1.InvalidatePreview()
+    End Sub
+
+    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
+        Me.Close()
+    End Sub
+
+    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
+        PrintPreviewControl1.Zoom = TrackBar1.Value / 100
+        Label8.Text = "Zoom : %" & TrackBar1.Value
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        PrintPreviewControl1.UseAntiAlias = CheckBox1.Checked
+    End Sub
+
+    Private Sub Label_MouseEnter(sender As Object, e As EventArgs) Handles Label1.MouseEnter, Label7.MouseEnter, Label11.MouseEnter, Label12.MouseEnter, Label13.MouseEnter
+        sender.BackColor = Color.FromArgb(193, 208, 227)
+    End Sub
+
+    Private Sub Label_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave, Label7.MouseLeave, Label11.MouseLeave, Label12.MouseLeave, Label13.MouseLeave
+        sender.BackColor = Color.FromArgb(242, 242, 242)
+    End Sub
 End Class

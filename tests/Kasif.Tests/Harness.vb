@@ -5,7 +5,7 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Public Module Harness
+Friend Module Harness
     ''' <summary>The program's default form instances (My.Forms), as the forms themselves reach each other.</summary>
     Public ReadOnly Property Forms As Kasif.My.MyProject.MyForms
         Get
@@ -17,7 +17,7 @@ Public Module Harness
     Public Function FreshDatabase() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "kasif-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(dir, "data"))
-        Dim here = Path.GetDirectoryName(GetType(Harness).Assembly.Location)
+        Dim here = AppDomain.CurrentDomain.BaseDirectory
         File.Copy(Path.Combine(here, "data", "peryod.sql"), Path.Combine(dir, "data", "peryod.sql"))
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         Environment.CurrentDirectory = dir

@@ -68,12 +68,15 @@ Public Class TeachersTests
         InDialog("Form10") = Sub(f)
                                  Dim f10 = DirectCast(f, Kasif.Form10)
                                  f10.TextBox3.Text = "XX"
-                                 f10.Button1.PerformClick()   ' no name: a message, nothing saved
+                                 ' Posted, so that its message box opens outside the answerer's tick.
+                                 f10.BeginInvoke(Sub()
+                                                     f10.Button1.PerformClick()   ' no name: a message, nothing saved
+                                                     f10.Close()
+                                                 End Sub)
                                  InDialog("Form10") = Sub(g)
                                                           ikinci = DirectCast(g, Kasif.Form10).TextBox3.Text
                                                           g.Close()
                                                       End Sub
-                                 f10.Close()
                              End Sub
         Forms.Form9.Button1.PerformClick()
         Forms.Form9.Button1.PerformClick()
