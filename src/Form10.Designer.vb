@@ -165,7 +165,7 @@ Partial Class Form10
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(120, 20)
         Me.NumericUpDown1.TabIndex = 5
-        Me.NumericUpDown1.Value = New Decimal(New Integer() {8, 0, 0, 0})
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {16, 0, 0, 0})
         '
         'GroupBox1
         '

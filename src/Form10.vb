@@ -39,7 +39,7 @@ Public Class Form10
         End If
 
         Form9.ogretmenleri_listele()
-        Dispose()
+        Close()
     End Sub
 
     Private Sub Form10_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

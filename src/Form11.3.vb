@@ -173,12 +173,12 @@ Partial Public Class Form11
 #Region "KOYULACAKSINIFLARGRİDSELECTED"
 
     ''' <summary>
-    ''' This reacts only after Load has completed. Selection changes made during loading are
-    ''' ignored.
+    ''' This reacts only after Load has completed and when a row is current. Selection changes made
+    ''' during loading, and those of a cleared or rebound list (no current row), are ignored.
     ''' </summary>
     Private Sub DataGridView3_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView3.SelectionChanged
 
-        If islemyap = True Then
+        If islemyap = True AndAlso DataGridView3.CurrentRow IsNot Nothing Then
             sinif_sec()
         End If
 

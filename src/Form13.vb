@@ -96,7 +96,7 @@ Partial Public Class Form13
     End Sub
 
     Private Sub DataGridView3_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView3.SelectionChanged
-        If islemyap Then
+        If islemyap AndAlso DataGridView3.CurrentRow IsNot Nothing Then
             ogretmen_sec()
         End If
     End Sub

@@ -2,7 +2,7 @@ Partial Public Class Form20
     Inherits System.Windows.Forms.Form
 
     '///////////////////////////////////*GLOBAL DEĞİŞKENLER*/////////////////////////////////////////////////////////
-    Dim SecAnaRenk, SecAltRenk As Color 'renkler...
+    Dim SecAnaRenk As Color = Color.FromArgb(28, 113, 170), SecAltRenk As Color = Color.FromArgb(140, 198, 236) 'renkler...
     ''' <summary>
     ''' Largest number of periods in the morning or afternoon half, from 0 to 16. It is set once, at
     ''' the end of loading.

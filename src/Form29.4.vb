@@ -46,6 +46,192 @@ Partial Public Class Form29
 
     End Sub
 
+    ''' <summary>
+    ''' The Kaşif id the transfer gives a Progmatic id: its row in the grid plus 1, or -1 when it is not listed.
+    ''' </summary>
+    Function kasif_idbul(ByVal grid As DataGridView, ByVal progmaticid As String) As Integer
+        For i = 0 To grid.Rows.Count - 1
+            If Trim(progmaticid) <> "" And Trim(grid.Rows(i).Cells(0).Value) = Trim(progmaticid) Then Return i + 1
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>
+    ''' BİLGİLERİ KAŞİFE AKTAR: as Form44 does for BILSA, Kaşif's lessons, classes, teachers and everything built on
+    ''' them are cleared as the bulk delete (FORM35) clears them, then the four grids are written, each row taking
+    ''' its position plus 1 as its Kaşif id; each DataGridView4 row becomes a TABLO_SOD row with its TABLO_ATAMA
+    ''' blocks from tablo_atama_isle.
+    ''' </summary>
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        If DataGridView2.Rows.Count = 0 Then
+            MsgBox("          Aktarılacak Bilgi Bulunamadı. Lütfen Önce 'BILGILERI GETIR' Butonuna Basarak Progmatic Programınızdaki Bilgileri Alınız.", , "UYARI")
+            Exit Sub
+        End If
+        If MsgBox("Kaşif Programınızdaki Tüm Ders, Sınıf, Öğretmen ve Ders Atama Bilgileriniz Silinecek, Yerlerine Listelerdeki Bilgiler Yazılacaktır. Onaylıyor Musunuz?", MsgBoxStyle.YesNo, "ONAY") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        TABLO_ATAMATableAdapter.tumunusil()
+        TABLO_SODTableAdapter.tumunusil()
+        TABLO_DERSTableAdapter.tumunusil()
+        TABLO_SINIFTableAdapter.tumunusil()
+        TABLO_SINIF_GIRIS_CIKISTableAdapter.tumunusil()
+        TABLO_OGRETMENTableAdapter.tumunusil()
+        TABLO_DERS_SAATI_KISITLAMATableAdapter.tumunusil()
+        TABLO_DERS_VS_DERS_KISITLAMATableAdapter.tumunusil()
+        TABLO_SINIF_KADROTableAdapter.tumunusil()
+        RSODTableAdapter.tumunusil()
+        GUN_OGRETMENTableAdapter.tumunusil()
+        GUN_SINIFTableAdapter.tumunusil()
+        OGRETMEN_CARSAFTableAdapter.tumunusil()
+        OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.tumunusil()
+        SINIF_CARSAFTableAdapter.tumunusil()
+        SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.tumunusil()
+
+        Dim ENG As New DAO.DBEngine
+        Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Dim RS As DAO.Recordset
+        Dim a, c As Integer
+        Dim dizi() As String
+        Dim gunler() As String = {"PAZARTESI", "SALI", "CARSAMBA", "PERSEMBE", "CUMA", "CUMARTESI", "PAZAR"}
+
+        ' Progmatic gives no flags or closed hours for a lesson: it is written as a new lesson of Form5 is.
+        RS = DB.OpenRecordset("TABLO_DERS")
+        For a = 0 To DataGridView2.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = a + 1
+            RS.Fields("DERS_ADI").Value = Trim(DataGridView2.Rows(a).Cells(1).Value)
+            RS.Fields("DERS_KISA_ADI").Value = Trim(DataGridView2.Rows(a).Cells(2).Value)
+            RS.Fields("HDS").Value = Val(DataGridView2.Rows(a).Cells(3).Value)
+            dizi = Split(DataGridView2.Rows(a).Cells(4).Value, "+")
+            For c = 0 To 6
+                RS.Fields("DAGILIM_" & (c + 1)).Value = If(c <= UBound(dizi), Val(dizi(c)), 0)
+            Next
+            RS.Fields("BOLUNEBILIR").Value = False
+            RS.Fields("BIRLESEBILIR").Value = False
+            RS.Fields("RENK").Value = Color.White.ToArgb()
+            RS.Fields("DERS_SAAT_TABLOSU").Value = StrDup(136, "1")
+            RS.Update(1, False)
+        Next
+
+        RS = DB.OpenRecordset("TABLO_SINIF")
+        For a = 0 To DataGridView3.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = a + 1
+            RS.Fields("SINIF_ADI").Value = Trim(DataGridView3.Rows(a).Cells(1).Value)
+            RS.Fields("SUBE_ID").Value = 0
+            RS.Fields("ALAN_ID").Value = 0
+            RS.Update(1, False)
+        Next
+
+        ' Monday to Friday's "first-last" period (columns 2 to 6) into the class's HAFTA_NO 0 row; no weekend.
+        RS = DB.OpenRecordset("TABLO_SINIF_GIRIS_CIKIS")
+        For a = 0 To DataGridView3.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = a + 1
+            RS.Fields("SINIF_ID").Value = a + 1
+            RS.Fields("HAFTA_NO").Value = 0
+            For c = 0 To 6
+                dizi = Split(If(c < 5, DataGridView3.Rows(a).Cells(c + 2).Value, "") & "-", "-")
+                RS.Fields(gunler(c) & "_GIRIS").Value = Val(dizi(0))
+                RS.Fields(gunler(c) & "_CIKIS").Value = Val(dizi(1))
+            Next
+            RS.Update(1, False)
+        Next
+
+        ' The five days' open ("1") and closed ("0") periods (columns 8 to 12) and an open weekend make the same
+        ' 112-character table Form44 writes. Progmatic gives no daily maximum: 16, as Form44 gives when BILSA has none.
+        RS = DB.OpenRecordset("TABLO_OGRETMEN")
+        For a = 0 To DataGridView1.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = a + 1
+            RS.Fields("ADI").Value = Trim(DataGridView1.Rows(a).Cells(1).Value)
+            RS.Fields("KODU").Value = Trim(DataGridView1.Rows(a).Cells(2).Value)
+            RS.Fields("BRANSI").Value = Trim(DataGridView1.Rows(a).Cells(3).Value)
+            RS.Fields("UNVAN_ID").Value = 1
+            RS.Fields("NOBET_GUN_ID").Value = 0
+            RS.Fields("MAX_SAAT_ADEDI").Value = 16
+            RS.Fields("KAPALI_SAAT_TABLOSU_1").Value = DataGridView1.Rows(a).Cells(8).Value & DataGridView1.Rows(a).Cells(9).Value & DataGridView1.Rows(a).Cells(10).Value & DataGridView1.Rows(a).Cells(11).Value & DataGridView1.Rows(a).Cells(12).Value & StrDup(32, "1")
+            RS.Fields("NOBET_YERI").Value = ""
+            RS.Fields("TELEFONU").Value = ""
+            RS.Update(1, False)
+        Next
+
+        ' A record whose lesson or first class is not in the lists is not written.
+        Dim sodid As Integer = 0
+        Dim siniflar, ogretmenler As String
+        tabloatamatut.Rows.Clear()
+        RS = DB.OpenRecordset("TABLO_SOD")
+        For a = 0 To DataGridView4.Rows.Count - 1
+            siniflar = ""
+            For Each s As String In Split(DataGridView4.Rows(a).Cells(5).Value, "~")
+                siniflar = siniflar & "~" & kasif_idbul(DataGridView3, s)
+            Next
+            ogretmenler = ""
+            For Each o As String In Split(DataGridView4.Rows(a).Cells(7).Value, "~")
+                ogretmenler = ogretmenler & "~" & kasif_idbul(DataGridView1, o)
+            Next
+            If kasif_idbul(DataGridView2, DataGridView4.Rows(a).Cells(6).Value) > 0 And Val(Mid(siniflar, 2)) > 0 Then
+                sodid = sodid + 1
+                sod_yaz(RS, sodid, kasif_idbul(DataGridView2, DataGridView4.Rows(a).Cells(6).Value), Mid(siniflar, 2), Mid(ogretmenler, 2))
+                tablo_atama_isle(sodid, Trim(DataGridView4.Rows(a).Cells(6).Value))
+            End If
+        Next
+        atama_yaz(DB)
+        DB.Close()
+        MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
+    End Sub
+
+    ''' <summary>
+    ''' One TABLO_SOD row as Form11 writes one: the "~"-joined class ids go to SINIF_ID_1..10 and the teacher ids to
+    ''' OGRETMEN_ID_1..10, -1 marking an empty slot.
+    ''' </summary>
+    Function sod_yaz(ByVal RS As DAO.Recordset, ByVal sodid As Integer, ByVal dersid As String, ByVal siniflar As String, ByVal ogretmenler As String)
+        Dim s() As String = Split(siniflar, "~")
+        Dim o() As String = Split(ogretmenler, "~")
+        Dim c, adet As Integer
+        RS.AddNew()
+        RS.Fields("INDEX").Value = sodid
+        RS.Fields("SINIF_ID").Value = 0
+        RS.Fields("OGRETMEN_ID").Value = 0
+        RS.Fields("DERS_ID").Value = Val(dersid)
+        RS.Fields("HAFTA_NO").Value = 0
+        adet = 0
+        For c = 1 To 10
+            RS.Fields("OGRETMEN_ID_" & c).Value = If(c <= o.Length AndAlso Val(o(c - 1)) > 0, Val(o(c - 1)), -1)
+            If RS.Fields("OGRETMEN_ID_" & c).Value > 0 Then adet = adet + 1
+        Next
+        RS.Fields("OGRETMEN_SAYISI").Value = Math.Max(adet, 1)
+        adet = 0
+        For c = 1 To 10
+            RS.Fields("SINIF_ID_" & c).Value = If(c <= s.Length AndAlso Val(s(c - 1)) > 0, Val(s(c - 1)), -1)
+            If RS.Fields("SINIF_ID_" & c).Value > 0 Then adet = adet + 1
+        Next
+        RS.Fields("SINIF_SAYISI").Value = adet
+        RS.Update(1, False)
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' The blocks tablo_atama_isle gathered in tabloatamatut (INDEX, SOD_ID, SURE) into TABLO_ATAMA, not yet placed,
+    ''' as Form11 writes them.
+    ''' </summary>
+    Function atama_yaz(ByVal DB As DAO.Database)
+        Dim RS As DAO.Recordset = DB.OpenRecordset("TABLO_ATAMA")
+        For i = 0 To tabloatamatut.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = Val(tabloatamatut.Rows(i).Cells(0).Value)
+            RS.Fields("SOD_ID").Value = Val(tabloatamatut.Rows(i).Cells(1).Value)
+            RS.Fields("HAFTA_NO").Value = 0
+            RS.Fields("SURE").Value = Val(tabloatamatut.Rows(i).Cells(2).Value)
+            RS.Fields("GUN_ID").Value = -1
+            RS.Fields("SAAT_ID").Value = -1
+            RS.Fields("YERLESTIMI").Value = False
+            RS.Fields("CAKILDIMI").Value = False
+            RS.Update(1, False)
+        Next
+        Return 1
+    End Function
+
 
     Private Sub DataGridView2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
 

@@ -34,6 +34,7 @@ Partial Class Form29
         Me.DataGridView3 = New System.Windows.Forms.DataGridView()
         Me.DataGridView4 = New System.Windows.Forms.DataGridView()
         Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.tabloatamatut = New System.Windows.Forms.DataGridView()
@@ -75,6 +76,22 @@ Partial Class Form29
         Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TABLO_ATAMATableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_ATAMATableAdapter()
+        Me.TABLO_SODTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_SODTableAdapter()
+        Me.TABLO_DERSTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_DERSTableAdapter()
+        Me.TABLO_SINIFTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_SINIFTableAdapter()
+        Me.TABLO_SINIF_GIRIS_CIKISTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_SINIF_GIRIS_CIKISTableAdapter()
+        Me.TABLO_OGRETMENTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_OGRETMENTableAdapter()
+        Me.TABLO_DERS_SAATI_KISITLAMATableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_DERS_SAATI_KISITLAMATableAdapter()
+        Me.TABLO_DERS_VS_DERS_KISITLAMATableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_DERS_VS_DERS_KISITLAMATableAdapter()
+        Me.TABLO_SINIF_KADROTableAdapter = New Kasif.peryodDataSetTableAdapters.TABLO_SINIF_KADROTableAdapter()
+        Me.RSODTableAdapter = New Kasif.peryodDataSetTableAdapters.RSODTableAdapter()
+        Me.GUN_OGRETMENTableAdapter = New Kasif.peryodDataSetTableAdapters.GUN_OGRETMENTableAdapter()
+        Me.GUN_SINIFTableAdapter = New Kasif.peryodDataSetTableAdapters.GUN_SINIFTableAdapter()
+        Me.OGRETMEN_CARSAFTableAdapter = New Kasif.peryodDataSetTableAdapters.OGRETMEN_CARSAFTableAdapter()
+        Me.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter = New Kasif.peryodDataSetTableAdapters.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter()
+        Me.SINIF_CARSAFTableAdapter = New Kasif.peryodDataSetTableAdapters.SINIF_CARSAFTableAdapter()
+        Me.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter = New Kasif.peryodDataSetTableAdapters.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -248,7 +265,7 @@ Partial Class Form29
         '
         'DataGridViewTextBoxColumn20
         '
-        Me.DataGridViewTextBoxColumn20.HeaderText = "PLNID"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "HDS"
         Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
         Me.DataGridViewTextBoxColumn20.ReadOnly = True
         Me.DataGridViewTextBoxColumn20.Width = 80
@@ -444,8 +461,20 @@ Partial Class Form29
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(575, 20)
         Me.Label2.TabIndex = 7
-        Me.Label2.Text = "DERSLER"
+        Me.Label2.Text = "DERSLER (DAĞILIMI DÜZELTMEK İÇİN DERSİN ÜZERİNE ÇİFT TIKLAYIN)"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.SystemColors.GradientActiveCaption
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label3.Location = New System.Drawing.Point(597, 224)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(575, 20)
+        Me.Label3.TabIndex = 10
+        Me.Label3.Text = "SINIFLAR (GÜNLÜK DERS SAATLERİNİ DÜZELTMEK İÇİN SINIFIN ÜZERİNE ÇİFT TIKLAYIN)"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label6
         '
@@ -471,6 +500,70 @@ Partial Class Form29
         Me.Button2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'TABLO_ATAMATableAdapter
+        '
+        Me.TABLO_ATAMATableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_SODTableAdapter
+        '
+        Me.TABLO_SODTableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_DERSTableAdapter
+        '
+        Me.TABLO_DERSTableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_SINIFTableAdapter
+        '
+        Me.TABLO_SINIFTableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_SINIF_GIRIS_CIKISTableAdapter
+        '
+        Me.TABLO_SINIF_GIRIS_CIKISTableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_OGRETMENTableAdapter
+        '
+        Me.TABLO_OGRETMENTableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_DERS_SAATI_KISITLAMATableAdapter
+        '
+        Me.TABLO_DERS_SAATI_KISITLAMATableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_DERS_VS_DERS_KISITLAMATableAdapter
+        '
+        Me.TABLO_DERS_VS_DERS_KISITLAMATableAdapter.ClearBeforeFill = True
+        '
+        'TABLO_SINIF_KADROTableAdapter
+        '
+        Me.TABLO_SINIF_KADROTableAdapter.ClearBeforeFill = True
+        '
+        'RSODTableAdapter
+        '
+        Me.RSODTableAdapter.ClearBeforeFill = True
+        '
+        'GUN_OGRETMENTableAdapter
+        '
+        Me.GUN_OGRETMENTableAdapter.ClearBeforeFill = True
+        '
+        'GUN_SINIFTableAdapter
+        '
+        Me.GUN_SINIFTableAdapter.ClearBeforeFill = True
+        '
+        'OGRETMEN_CARSAFTableAdapter
+        '
+        Me.OGRETMEN_CARSAFTableAdapter.ClearBeforeFill = True
+        '
+        'OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter
+        '
+        Me.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.ClearBeforeFill = True
+        '
+        'SINIF_CARSAFTableAdapter
+        '
+        Me.SINIF_CARSAFTableAdapter.ClearBeforeFill = True
+        '
+        'SINIF_HAFTALIK_DERS_PROGRAMITableAdapter
+        '
+        Me.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.ClearBeforeFill = True
+        '
         'Form29
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -480,6 +573,7 @@ Partial Class Form29
         Me.Controls.Add(Me.tabloatamatut)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.DataGridView4)
+        Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.DataGridView3)
         Me.Controls.Add(Me.DataGridView2)
@@ -504,6 +598,23 @@ Partial Class Form29
 
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents TABLO_ATAMATableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_ATAMATableAdapter
+    Friend WithEvents TABLO_SODTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_SODTableAdapter
+    Friend WithEvents TABLO_DERSTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_DERSTableAdapter
+    Friend WithEvents TABLO_SINIFTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_SINIFTableAdapter
+    Friend WithEvents TABLO_SINIF_GIRIS_CIKISTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_SINIF_GIRIS_CIKISTableAdapter
+    Friend WithEvents TABLO_OGRETMENTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_OGRETMENTableAdapter
+    Friend WithEvents TABLO_DERS_SAATI_KISITLAMATableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_DERS_SAATI_KISITLAMATableAdapter
+    Friend WithEvents TABLO_DERS_VS_DERS_KISITLAMATableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_DERS_VS_DERS_KISITLAMATableAdapter
+    Friend WithEvents TABLO_SINIF_KADROTableAdapter As Kasif.peryodDataSetTableAdapters.TABLO_SINIF_KADROTableAdapter
+    Friend WithEvents RSODTableAdapter As Kasif.peryodDataSetTableAdapters.RSODTableAdapter
+    Friend WithEvents GUN_OGRETMENTableAdapter As Kasif.peryodDataSetTableAdapters.GUN_OGRETMENTableAdapter
+    Friend WithEvents GUN_SINIFTableAdapter As Kasif.peryodDataSetTableAdapters.GUN_SINIFTableAdapter
+    Friend WithEvents OGRETMEN_CARSAFTableAdapter As Kasif.peryodDataSetTableAdapters.OGRETMEN_CARSAFTableAdapter
+    Friend WithEvents OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter As Kasif.peryodDataSetTableAdapters.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter
+    Friend WithEvents SINIF_CARSAFTableAdapter As Kasif.peryodDataSetTableAdapters.SINIF_CARSAFTableAdapter
+    Friend WithEvents SINIF_HAFTALIK_DERS_PROGRAMITableAdapter As Kasif.peryodDataSetTableAdapters.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn

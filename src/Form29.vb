@@ -38,7 +38,7 @@ Partial Public Class Form29
             ' exist. Files 2 to 4 are closed again before any reading.
             FileOpen(1, "C:\alfabe\Progmatic\01\lesson.prg", OpenMode.Random, , , Len(Dersler))
         Catch ex As Exception
-            MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'lessons.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\lesson.prg Dosyası Bilgisayarınızda Olmalıdır.", , "UYARI")
+            MsgBox("          Progmatic Programı Bilgisayarınızda Bulunamadı veya 'lesson.prg' Dosyası Silinmiş. C:\alfabe\Progmatic\01\lesson.prg Dosyası Bilgisayarınızda Olmalıdır.", , "UYARI")
             FileClose(1)
             Exit Sub
 
@@ -78,11 +78,10 @@ Partial Public Class Form29
 
         End Try
 
-        Dim boyut As New System.IO.FileInfo("C:\alfabe\Progmatic\01\lesson.prg")
         FileClose(2)
         FileClose(3)
         FileClose(4)
-        Dim boy As Long = boyut.Length()
+        Dim boy As Long = LOF(1)
         ' Only whole 292-byte lesson records are counted. For example, 2920 bytes gives 10
         ' records, and FileGet record numbers start at 1.
         Dim max_dersdeger As Integer = Int(boy / 292)
@@ -234,15 +233,14 @@ Partial Public Class Form29
 
     Function siniflarigetir()
         Dim Siniflar As Siniflar
-        Dim boyut As New System.IO.FileInfo("C:\alfabe\Progmatic\01\clss.prg")
-        Dim boy As Long = boyut.Length()
+        FileOpen(1, "C:\alfabe\Progmatic\01\clss.prg", OpenMode.Random, , , Len(Siniflar))
+        Dim boy As Long = LOF(1)
         ' Only whole 1364-byte records are counted. For example, 4092 bytes gives 3 classes and
         ' any leftover bytes are ignored.
         Dim max_degerleri As Integer = Int(boy / 1364)
         Dim i As Integer
         Dim sinifadi As String
         DataGridView3.Rows.Clear()
-        FileOpen(1, "C:\alfabe\Progmatic\01\clss.prg", OpenMode.Random, , , Len(Siniflar))
         For i = 1 To max_degerleri
             FileGet(1, Siniflar, i)
             sinifadi = temizle(Siniflar.sinifadi).Substring(0, Asc(Siniflar.uzunluk_sinifadi))
@@ -419,8 +417,8 @@ Partial Public Class Form29
 
     Function ogretmenlerigetir()
         Dim Ogretmenler As Ogretmenler
-        Dim boyut As New System.IO.FileInfo("C:\alfabe\Progmatic\01\teacher.prg")
-        Dim boy As Long = boyut.Length()
+        FileOpen(1, "C:\alfabe\Progmatic\01\teacher.prg", OpenMode.Random, , , Len(Ogretmenler))
+        Dim boy As Long = LOF(1)
         ' Teacher records are 7060 bytes each, and only whole records are read.
         Dim max_degerleri As Integer = Int(boy / 7060)
         Dim i As Integer
@@ -428,7 +426,6 @@ Partial Public Class Form29
         Dim brans As String
         Dim kisaad As String
         DataGridView1.Rows.Clear()
-        FileOpen(1, "C:\alfabe\Progmatic\01\teacher.prg", OpenMode.Random, , , Len(Ogretmenler))
 
 
         For i = 1 To max_degerleri

@@ -470,7 +470,7 @@ Partial Public Class Form44
     ''' <summary>
     ''' This is the only place the counter is set back to 1.
     ''' </summary>
-    Private Sub Form44_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form44_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'DİKKAT DİKKAT BURADA PROGRAM İÇİN ZORUNLU OLARAK BELİRMLEME YAPILIYOR
         'BURADAKİ ESKİ ATAMALARIN ÇALIŞMAYACAĞI
         atamaindex = 1
@@ -479,5 +479,182 @@ Partial Public Class Form44
     Private Sub Label6_Click(sender As System.Object, e As System.EventArgs) Handles Label6.Click
         My.Forms.Form45.ShowDialog()
     End Sub
+
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
+        OpenFD2.FileName = "HDP02.mdb"
+        OpenFD2.Filter = "BİLSA Veritabanı (*.mdb)|*.mdb"
+        If OpenFD2.ShowDialog() = DialogResult.OK Then
+            TextBox8.Text = OpenFD2.FileName
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' BILGILERI KAŞİFE AKTAR: Kaşif's lessons, classes, teachers and everything built on them are cleared as the
+    ''' bulk delete (FORM35) clears them, then the rows read into DataGridView2, 3, 1 and 4 are written with the
+    ''' Kaşif ids they were given: one TABLO_SOD row per class and lesson, and its TABLO_ATAMA blocks from
+    ''' tablo_atama_isle.
+    ''' </summary>
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        If DataGridView2.Rows.Count = 0 Then
+            MsgBox("          Aktarılacak Bilgi Bulunamadı. Lütfen Önce 'BILGILERI GETIR' Butonuna Basarak Bilsa Programınızdaki Bilgileri Alınız.", , "UYARI")
+            Exit Sub
+        End If
+        If MsgBox("Kaşif Programınızdaki Tüm Ders, Sınıf, Öğretmen ve Ders Atama Bilgileriniz Silinecek, Yerlerine Listelerdeki Bilgiler Yazılacaktır. Onaylıyor Musunuz?", MsgBoxStyle.YesNo, "ONAY") = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        TABLO_ATAMATableAdapter.tumunusil()
+        TABLO_SODTableAdapter.tumunusil()
+        TABLO_DERSTableAdapter.tumunusil()
+        TABLO_SINIFTableAdapter.tumunusil()
+        TABLO_SINIF_GIRIS_CIKISTableAdapter.tumunusil()
+        TABLO_OGRETMENTableAdapter.tumunusil()
+        TABLO_DERS_SAATI_KISITLAMATableAdapter.tumunusil()
+        TABLO_DERS_VS_DERS_KISITLAMATableAdapter.tumunusil()
+        TABLO_SINIF_KADROTableAdapter.tumunusil()
+        RSODTableAdapter.tumunusil()
+        GUN_OGRETMENTableAdapter.tumunusil()
+        GUN_SINIFTableAdapter.tumunusil()
+        OGRETMEN_CARSAFTableAdapter.tumunusil()
+        OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.tumunusil()
+        SINIF_CARSAFTableAdapter.tumunusil()
+        SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.tumunusil()
+
+        Dim ENG As New DAO.DBEngine
+        Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Dim RS As DAO.Recordset
+        Dim a, c As Integer
+        Dim dizi() As String
+        Dim gunler() As String = {"PAZARTESI", "SALI", "CARSAMBA", "PERSEMBE", "CUMA", "CUMARTESI", "PAZAR"}
+
+        RS = DB.OpenRecordset("TABLO_DERS")
+        For a = 0 To DataGridView2.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = Val(DataGridView2.Rows(a).Cells(5).Value)
+            RS.Fields("DERS_ADI").Value = Trim(DataGridView2.Rows(a).Cells(1).Value)
+            RS.Fields("DERS_KISA_ADI").Value = Trim(DataGridView2.Rows(a).Cells(2).Value)
+            RS.Fields("HDS").Value = Val(DataGridView2.Rows(a).Cells(3).Value)
+            ' "4+2+1" gives DAGILIM_1..3 = 4, 2, 1 and 0 for the rest.
+            dizi = Split(DataGridView2.Rows(a).Cells(4).Value, "+")
+            For c = 0 To 6
+                RS.Fields("DAGILIM_" & (c + 1)).Value = If(c <= UBound(dizi), Val(dizi(c)), 0)
+            Next
+            RS.Fields("BOLUNEBILIR").Value = (DataGridView2.Rows(a).Cells(7).Value = "E")
+            RS.Fields("BIRLESEBILIR").Value = (DataGridView2.Rows(a).Cells(8).Value = "E")
+            RS.Fields("RENK").Value = Color.White.ToArgb()
+            RS.Fields("DERS_SAAT_TABLOSU").Value = DataGridView2.Rows(a).Cells(6).Value
+            RS.Update(1, False)
+        Next
+
+        RS = DB.OpenRecordset("TABLO_SINIF")
+        For a = 0 To DataGridView3.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = Val(DataGridView3.Rows(a).Cells(11).Value)
+            RS.Fields("SINIF_ADI").Value = Trim(DataGridView3.Rows(a).Cells(1).Value)
+            RS.Fields("SUBE_ID").Value = 0
+            RS.Fields("ALAN_ID").Value = 0
+            RS.Fields("KAPALI_SAAT_TABLOSU").Value = DataGridView3.Rows(a).Cells(14).Value
+            RS.Fields("SINIF_TIP_ID").Value = 0
+            RS.Fields("YEMEK_UYGULANIYOR").Value = (DataGridView3.Rows(a).Cells(12).Value = "E")
+            RS.Fields("YEMEK_SAATI").Value = Val(DataGridView3.Rows(a).Cells(13).Value)
+            RS.Update(1, False)
+        Next
+
+        ' Each day's "first-last" period (PT..PZ) into the class's HAFTA_NO 0 row, the one Form11 counts.
+        RS = DB.OpenRecordset("TABLO_SINIF_GIRIS_CIKIS")
+        For a = 0 To DataGridView3.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = a + 1
+            RS.Fields("SINIF_ID").Value = Val(DataGridView3.Rows(a).Cells(11).Value)
+            RS.Fields("HAFTA_NO").Value = 0
+            For c = 0 To 6
+                dizi = Split(DataGridView3.Rows(a).Cells(c + 2).Value & "-", "-")
+                RS.Fields(gunler(c) & "_GIRIS").Value = Val(dizi(0))
+                RS.Fields(gunler(c) & "_CIKIS").Value = Val(dizi(1))
+            Next
+            RS.Update(1, False)
+        Next
+
+        RS = DB.OpenRecordset("TABLO_OGRETMEN")
+        For a = 0 To DataGridView1.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = Val(DataGridView1.Rows(a).Cells(6).Value)
+            RS.Fields("ADI").Value = Trim(DataGridView1.Rows(a).Cells(1).Value)
+            RS.Fields("KODU").Value = Trim(DataGridView1.Rows(a).Cells(2).Value)
+            RS.Fields("BRANSI").Value = Trim(DataGridView1.Rows(a).Cells(3).Value)
+            RS.Fields("UNVAN_ID").Value = 1
+            RS.Fields("NOBET_GUN_ID").Value = 0
+            RS.Fields("MAX_SAAT_ADEDI").Value = Val(DataGridView1.Rows(a).Cells(4).Value)
+            RS.Fields("KAPALI_SAAT_TABLOSU_1").Value = DataGridView1.Rows(a).Cells(5).Value
+            RS.Fields("NOBET_YERI").Value = ""
+            RS.Fields("TELEFONU").Value = ""
+            RS.Update(1, False)
+        Next
+
+        ' A row whose class or lesson was not found in the lists (empty Kaşif id) is not written.
+        Dim sodid As Integer = 0
+        tabloatamatut.Rows.Clear()
+        RS = DB.OpenRecordset("TABLO_SOD")
+        For a = 0 To DataGridView4.Rows.Count - 1
+            If Val(DataGridView4.Rows(a).Cells(5).Value) > 0 And Val(DataGridView4.Rows(a).Cells(6).Value) > 0 Then
+                sodid = sodid + 1
+                sod_yaz(RS, sodid, DataGridView4.Rows(a).Cells(6).Value, DataGridView4.Rows(a).Cells(5).Value, DataGridView4.Rows(a).Cells(7).Value)
+                tablo_atama_isle(sodid, Trim(DataGridView4.Rows(a).Cells(6).Value))
+            End If
+        Next
+        atama_yaz(DB)
+        DB.Close()
+        MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
+    End Sub
+
+    ''' <summary>
+    ''' One TABLO_SOD row as Form11 writes one: the "~"-joined class ids go to SINIF_ID_1..10 and the teacher ids to
+    ''' OGRETMEN_ID_1..10, -1 marking an empty slot.
+    ''' </summary>
+    Function sod_yaz(ByVal RS As DAO.Recordset, ByVal sodid As Integer, ByVal dersid As String, ByVal siniflar As String, ByVal ogretmenler As String)
+        Dim s() As String = Split(siniflar, "~")
+        Dim o() As String = Split(ogretmenler, "~")
+        Dim c, adet As Integer
+        RS.AddNew()
+        RS.Fields("INDEX").Value = sodid
+        RS.Fields("SINIF_ID").Value = 0
+        RS.Fields("OGRETMEN_ID").Value = 0
+        RS.Fields("DERS_ID").Value = Val(dersid)
+        RS.Fields("HAFTA_NO").Value = 0
+        adet = 0
+        For c = 1 To 10
+            RS.Fields("OGRETMEN_ID_" & c).Value = If(c <= o.Length AndAlso Val(o(c - 1)) > 0, Val(o(c - 1)), -1)
+            If RS.Fields("OGRETMEN_ID_" & c).Value > 0 Then adet = adet + 1
+        Next
+        RS.Fields("OGRETMEN_SAYISI").Value = Math.Max(adet, 1)
+        adet = 0
+        For c = 1 To 10
+            RS.Fields("SINIF_ID_" & c).Value = If(c <= s.Length AndAlso Val(s(c - 1)) > 0, Val(s(c - 1)), -1)
+            If RS.Fields("SINIF_ID_" & c).Value > 0 Then adet = adet + 1
+        Next
+        RS.Fields("SINIF_SAYISI").Value = adet
+        RS.Update(1, False)
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' The blocks tablo_atama_isle gathered in tabloatamatut (INDEX, SOD_ID, SURE) into TABLO_ATAMA, not yet placed,
+    ''' as Form11 writes them.
+    ''' </summary>
+    Function atama_yaz(ByVal DB As DAO.Database)
+        Dim RS As DAO.Recordset = DB.OpenRecordset("TABLO_ATAMA")
+        For i = 0 To tabloatamatut.Rows.Count - 1
+            RS.AddNew()
+            RS.Fields("INDEX").Value = Val(tabloatamatut.Rows(i).Cells(0).Value)
+            RS.Fields("SOD_ID").Value = Val(tabloatamatut.Rows(i).Cells(1).Value)
+            RS.Fields("HAFTA_NO").Value = 0
+            RS.Fields("SURE").Value = Val(tabloatamatut.Rows(i).Cells(2).Value)
+            RS.Fields("GUN_ID").Value = -1
+            RS.Fields("SAAT_ID").Value = -1
+            RS.Fields("YERLESTIMI").Value = False
+            RS.Fields("CAKILDIMI").Value = False
+            RS.Update(1, False)
+        Next
+        Return 1
+    End Function
 
 End Class

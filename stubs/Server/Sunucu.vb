@@ -25,7 +25,11 @@ Module Sunucu
 
     ' Path -> handler. Each handler reads the request and returns the answer's body.
     Private ReadOnly Sayfalar As New Dictionary(Of String, Func(Of Istek, String))(StringComparer.OrdinalIgnoreCase) From {
-        {"/kontrol_panel.php", AddressOf LisansPaneli.Isle}
+        {"/kontrol_panel.php", AddressOf LisansPaneli.Isle},
+        {"/sorgu_ogretmen_senk_kasif.php", AddressOf OgretmenHesaplari.Isle},
+        {"/json/syncreply/GetCredit", AddressOf SmsGecidi.KrediSorgula},
+        {"/json/syncreply/SendInstantSms", AddressOf SmsGecidi.Gonder},
+        {"/sms_kredi_yukle", AddressOf SmsGecidi.KrediYukle}
     }
 
     Sub Main(ByVal args As String())

@@ -51,10 +51,15 @@ Namespace Global.System.Windows.Forms
             RaiseEvent DocumentCompleted(Me, New WebBrowserDocumentCompletedEventArgs(Adres))
         End Sub
 
-        Private Shared Function Getir(ByVal Adres As Uri, ByVal Govde As String) As String
+        ' The stand-in server's address for a URL of the code (ServerXMLHTTP's too, stubs/MSXML2).
+        Friend Shared Function SunucuAdresi(ByVal Adres As Uri) As String
             Dim Sunucu As String = Global.System.Configuration.ConfigurationSettings.AppSettings("StandInServer")
             If String.IsNullOrEmpty(Sunucu) Then Sunucu = "http://127.0.0.1:8765/"
-            Dim Istek As HttpWebRequest = WebRequest.Create(Sunucu.TrimEnd("/"c) + "/" + Adres.Host + Adres.PathAndQuery)
+            Return Sunucu.TrimEnd("/"c) + "/" + Adres.Host + Adres.PathAndQuery
+        End Function
+
+        Private Shared Function Getir(ByVal Adres As Uri, ByVal Govde As String) As String
+            Dim Istek As HttpWebRequest = WebRequest.Create(SunucuAdresi(Adres))
             Istek.Proxy = Nothing
             If Govde IsNot Nothing Then
                 Dim Veri As Byte() = Encoding.UTF8.GetBytes(Govde)

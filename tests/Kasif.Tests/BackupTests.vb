@@ -5,16 +5,20 @@ Public Class BackupTests
 
     Private ReadOnly Ogretmen As New Kasif.peryodDataSetTableAdapters.TABLO_OGRETMENTableAdapter
 
-    ' Form42 as Form41's button opens it; the action is the user's part, then the window is closed.
-    Private Sub Form42de(islem As Action(Of Kasif.Form42))
-        ' Posted, so that the message boxes it opens come outside the answerer's tick.
-        InDialog("Form42") = Sub(f) f.BeginInvoke(Sub()
-                                                      islem(DirectCast(f, Kasif.Form42))
-                                                      f.Close()
-                                                  End Sub)
+    ' Form41's button opens Form42 as a dialog; it is closed there and driven as a window of its own, so that its
+    ' message boxes are answered.
+    Private Function Form42() As Kasif.Form42
+        Dim acildi = False
+        InDialog("Form42") = Sub(f)
+                                 acildi = True
+                                 f.Close()
+                             End Sub
         Forms.Form41.Show()
         Forms.Form41.Button1.PerformClick()
-    End Sub
+        Assert.True(acildi)
+        Forms.Form42.Show()
+        Return Forms.Form42
+    End Function
 
     <Fact>
     Public Sub Yedek_alinir_ve_geri_yuklenir()
@@ -23,17 +27,16 @@ Public Class BackupTests
         Directory.CreateDirectory(yer)
         Ogretmen.ogretmen_ekle(1, "ZEHRA ÇELİK", "ZÇ", "FİZİK", 1, 0, 8, "", "")
         AnswerDialogs(DialogResult.OK, DialogResult.Yes, DialogResult.OK)
-        Form42de(Sub(f)
-                     f.TextBox2.Text = yer
-                     f.TextBox1.Text = "20 Kasim Yedek"
-                     f.Button2.PerformClick()
-                     ' A change after the backup, which the restore takes away.
-                     Ogretmen.ogretmen_ekle(2, "ALİ AK", "AA", "FİZİK", 1, 0, 8, "", "")
-                     f.Button4.PerformClick()                  ' makes yerel\Tampon and yerel\Yedek; its folder dialog is cancelled
-                     f.TextBox3.Text = Path.Combine(yer, "20 Kasim Yedek")
-                     f.Button3.PerformClick()
-                 End Sub)
-        Assert.Equal(4, Texts.Count)
+        Dim f = Form42()
+        f.TextBox2.Text = yer
+        f.TextBox1.Text = "20 Kasim Yedek"
+        f.Button2.PerformClick()
+        ' A change after the backup, which the restore takes away.
+        Ogretmen.ogretmen_ekle(2, "ALİ AK", "AA", "FİZİK", 1, 0, 8, "", "")
+        f.Button4.PerformClick()                  ' makes yerel\Tampon and yerel\Yedek; its folder dialog is cancelled
+        f.TextBox3.Text = Path.Combine(yer, "20 Kasim Yedek")
+        f.Button3.PerformClick()
+        Assert.Equal(4, Texts.Count)             ' the second is the folder dialog, cancelled
         Assert.StartsWith("          Programinizin Yedegi Sectiginiz Yere Basariyla Alindi", Texts(0))
         Assert.StartsWith("          Secmis Oldugunuz Yedekleme Programiniza Basariyla Geri Yuklendi", Texts(3))
         Assert.True(File.Exists(Path.Combine(yer, "20 Kasim Yedek", "derspro.gb")))
@@ -50,18 +53,17 @@ Public Class BackupTests
         Dim yer = Path.Combine(dir, "usb")
         Ogretmen.ogretmen_ekle(1, "ZEHRA ÇELİK", "ZÇ", "FİZİK", 1, 0, 8, "", "")
         AnswerDialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No)
-        Form42de(Sub(f)
-                     f.TextBox2.Text = yer
-                     f.TextBox1.Text = "a/b"
-                     f.Button2.PerformClick()                  ' bad character: no backup
-                     f.TextBox1.Text = "Yedek"
-                     f.Button2.PerformClick()
-                     Ogretmen.ogretmen_ekle(2, "ALİ AK", "AA", "FİZİK", 1, 0, 8, "", "")
-                     f.TextBox3.Text = yer                     ' the folder above the backup
-                     f.Button3.PerformClick()
-                     f.TextBox3.Text = Path.Combine(yer, "Yedek")
-                     f.Button3.PerformClick()                  ' declined
-                 End Sub)
+        Dim f = Form42()
+        f.TextBox2.Text = yer
+        f.TextBox1.Text = "a/b"
+        f.Button2.PerformClick()                  ' bad character: no backup
+        f.TextBox1.Text = "Yedek"
+        f.Button2.PerformClick()
+        Ogretmen.ogretmen_ekle(2, "ALİ AK", "AA", "FİZİK", 1, 0, 8, "", "")
+        f.TextBox3.Text = yer                     ' the folder above the backup
+        f.Button3.PerformClick()
+        f.TextBox3.Text = Path.Combine(yer, "Yedek")
+        f.Button3.PerformClick()                  ' declined
         Assert.Equal(4, Texts.Count)
         Assert.StartsWith("          Windows Ortaminda", Texts(0))
         Assert.StartsWith("          Yedekleme Belirttiginiz Konumdan Yuklenemiyor", Texts(2))

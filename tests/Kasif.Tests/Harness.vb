@@ -27,11 +27,23 @@ Friend Module Harness
         Return dir
     End Function
 
+    ''' <summary>Raises the control's Click as the user's click would (a label has no PerformClick).</summary>
+    Public Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Calls the form's event handler of the given name with the event's arguments (a double-click on a
+    ''' grid cell, say).</summary>
+    Public Sub Raise(f As Form, handler As String, ParamArray args As Object())
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
     Public Texts As New List(Of String)
     Public Answers As New Queue(Of DialogResult)
     ''' <summary>What to do in a modal dialog of the given form name when it opens (the user's part), before it is closed.</summary>
     Public InDialog As New Dictionary(Of String, Action(Of Form))
     Private WithEvents Answerer As Timer
+    Private ReadOnly Busy As New HashSet(Of Form)
 
     ''' <summary>Answers each message box that opens from now on with the next of the given buttons (OK once they are
     ''' used up) and records its text; closes any other modal dialog with Cancel.</summary>
@@ -54,8 +66,15 @@ Friend Module Harness
             ElseIf InDialog.ContainsKey(f.Name) Then
                 Dim act = InDialog(f.Name)
                 InDialog.Remove(f.Name)
-                act(f)
-            Else
+                Dim dialog = f
+                ' Run from the dialog's own message loop, not inside this tick, so that the message boxes the action
+                ' opens are answered too.
+                Busy.Add(dialog)
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    act(dialog)
+                                                    Busy.Remove(dialog)
+                                                End Sub))
+            ElseIf Not Busy.Contains(f) Then
                 Texts.Add(f.Name)
                 f.DialogResult = DialogResult.Cancel
             End If

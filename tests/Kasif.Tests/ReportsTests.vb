@@ -10,7 +10,7 @@ Public Class ReportsTests
         ogr.ogretmen_ekle(1, "AYŞE YILMAZ", "AY", "MATEMATİK", 1, 2, 6, "", "")
         ogr.ogretmen_ekle(2, "ALİ AK", "AA", "TÜRKÇE", 4, 2, 6, "", "")
         Dim ders As New Kasif.peryodDataSetTableAdapters.TABLO_DERSTableAdapter
-        ders.Insert(1, "MATEMATİK", "MAT", 5, 2, 2, 1, 0, 0, 0, 0, False, False, 0, "")
+        ders.Insert(1, "COĞRAFYA", "COĞ", 5, 2, 2, 1, 0, 0, 0, 0, False, False, 0, "")
         ders.Insert(2, "TÜRKÇE", "TRK", 4, 2, 2, 0, 0, 0, 0, 0, False, False, 0, "")
         Dim sinif As New Kasif.peryodDataSetTableAdapters.TABLO_SINIFTableAdapter
         sinif.sinif_ekle(1, "10-A", 1, 1)
@@ -88,7 +88,7 @@ Public Class ReportsTests
                       "ALİ AK" & vbTab & vbTab & "TÜRKÇE" & vbTab & vbTab & "Müdür" & vbTab & vbTab & "AA", "", "DERS" & vbTab & "SINIF" & vbTab & "SAAT", "",
                       "Türkçe" & vbTab & "10-A" & vbTab & "4", "Toplam Ders Saati : 4", "ÖĞRETMENLERİN VERDİĞİ DERSLER"},
                      Kitap(dir).Split({vbCrLf, vbLf}, StringSplitOptions.None).Take(10).Select(Function(s) s.TrimEnd(vbTab(0))))
-        Assert.Contains("Matematik" & vbTab & "9-A" & vbTab & "5" & vbLf & "Toplam Ders Saati : 10", Kitap(dir).Replace(vbCr, ""))
+        Assert.Contains("Coğrafya" & vbTab & "9-A" & vbTab & "5" & vbLf & "Toplam Ders Saati : 10", Kitap(dir).Replace(vbCr, ""))
     End Sub
 
     <Fact>
@@ -105,21 +105,20 @@ Public Class ReportsTests
         Tikla(f19, "Label1")
         Dim satirlar = Kitap(dir).Replace(vbCr, "").Split(vbLf(0)).Select(Function(s) s.TrimEnd(vbTab(0))).ToArray()
         Assert.Equal({"SINIFLARIN ALDIĞI DERSLER", "", "SINIF ADI : 9-A", "", "DERSLER" & vbTab & "SAAT" & vbTab & "ÖĞRETMEN", "",
-                      "Matematik" & vbTab & "5" & vbTab & "AYŞE YILMAZ", "Toplam Ders Saati : 5", "SINIFLARIN ALDIĞI DERSLER"}, satirlar.Take(9))
+                      "Coğrafya" & vbTab & "5" & vbTab & "AYŞE YILMAZ", "Toplam Ders Saati : 5", "SINIFLARIN ALDIĞI DERSLER"}, satirlar.Take(9))
         Assert.Contains("Türkçe" & vbTab & "4" & vbTab & "ALİ AK" & vbLf & "Toplam Ders Saati : 9", String.Join(vbLf, satirlar))
     End Sub
 
     <Fact>
-    Public Sub Tek_sayfalik_rapor_onizlenir_ve_sayfa_ayarindan_sonra_bastan_cizilir()
+    Public Sub Tek_sayfalik_rapor_onizlenir_ve_yazdirilir()
         Dim dir = FreshDatabase()
         Okul(dir, {1, 2, 1})
         Call New Kasif.peryodDataSetTableAdapters.TABLO_SINIFTableAdapter().sinif_sil(1)
         AnswerDialogs()
         Dim f19 = Forms.Form19
         f19.Show()
-        Assert.Equal(1, Onizleme(f19.PrintPreviewControl1))    ' one class: one page, no error
-        f19.PrintPreviewControl1.InvalidatePreview()           ' as Label13 does after the page setup
-        Assert.Equal(1, Onizleme(f19.PrintPreviewControl1))
+        Assert.Equal(1, Onizleme(f19.PrintPreviewControl1))    ' one class: one page
+        Tikla(f19, "Label11")                                  ' a second pass starts again from the first class
         Assert.Equal(1, f19.SiraTut)
     End Sub
 End Class

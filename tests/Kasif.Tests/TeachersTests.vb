@@ -64,21 +64,22 @@ Public Class TeachersTests
         Dim dir = FreshDatabase()
         AnswerDialogs()
         Forms.Form9.Show()
-        Dim ikinci As String = Nothing
-        InDialog("Form10") = Sub(f)
-                                 Dim f10 = DirectCast(f, Kasif.Form10)
-                                 f10.TextBox3.Text = "XX"
-                                 ' Posted, so that its message box opens outside the answerer's tick.
-                                 f10.BeginInvoke(Sub()
-                                                     f10.Button1.PerformClick()   ' no name: a message, nothing saved
-                                                     f10.Close()
-                                                 End Sub)
-                                 InDialog("Form10") = Sub(g)
-                                                          ikinci = DirectCast(g, Kasif.Form10).TextBox3.Text
-                                                          g.Close()
-                                                      End Sub
+        Forms.Form10.islem = "yeni kayit"
+        Forms.Form10.Show()
+        Forms.Form10.TextBox3.Text = "XX"
+        Forms.Form10.Button1.PerformClick()          ' no name: a message, nothing saved
+        Forms.Form10.Close()
+        ' Closed without saving, the editor does not keep what was typed for the next new teacher.
+        InDialog("Form10") = Sub(g)
+                                 DirectCast(g, Kasif.Form10).TextBox1.Text = "ZEHRA"
+                                 g.Close()
                              End Sub
         Forms.Form9.Button1.PerformClick()
+        Dim ikinci As String = Nothing
+        InDialog("Form10") = Sub(g)
+                                 ikinci = DirectCast(g, Kasif.Form10).TextBox1.Text
+                                 g.Close()
+                             End Sub
         Forms.Form9.Button1.PerformClick()
         Assert.Equal({"LÜTFEN ÖĞRETMENİN ADINI VE SOYADINI YAZINIZ"}, Texts)
         Assert.Equal("", ikinci)

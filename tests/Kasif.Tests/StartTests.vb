@@ -1,0 +1,34 @@
+' The start: Form1's licence check against the stand-in licence server (which always refuses), the main menu in
+' unlicensed mode, the demo-limited item and the registration panel's own checks.
+Public Class StartTests
+    <Fact>
+    Public Sub Start_runs_the_licence_check_and_leaves_the_program_unlicensed()
+        FreshDatabase()
+        AnswerDialogs()
+        Dim f = Forms.Form1
+        f.Show()
+        Assert.Equal("0", f.Label68.Text)
+        Assert.NotEqual(48, f.Panel5.Left)
+        Assert.Empty(Texts)
+
+        ClickOn(f.Label9)
+        Assert.Equal(48, f.Panel5.Left)
+        Assert.Contains("DEMO KULLANIM SINIRINIZ DOLMUŞTUR", f.Label67.Text)
+        Assert.Empty(Texts)
+    End Sub
+
+    <Fact>
+    Public Sub Registration_asks_for_the_school_code_before_anything_is_sent()
+        FreshDatabase()
+        AnswerDialogs()
+        Dim f = Forms.Form1
+        f.Show()
+        f.Panel6.Visible = True
+        f.TextBox2.Text = " "
+        f.Button4.PerformClick()
+        Assert.Equal({"Okul Kodu Bilgisi Boş Bırakılamaz."}, Texts)
+        f.TextBox2.Text = "11111"
+        f.Button4.PerformClick()
+        Assert.Contains("Hatalı Girdiniz", Texts.Last())
+    End Sub
+End Class
