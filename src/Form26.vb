@@ -11,7 +11,9 @@ Public Class Form26
     Private Sub Form26_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TABLO_OGRETMENTableAdapter.Fill(Me.PeryodDataSet.TABLO_OGRETMEN)
         Me.OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.OGRETMEN_HAFTALIK_DERS_PROGRAMI)
-        PrintDocument1.DefaultPageSettings.Landscape = True
+        ' A4 yatay, as a paper as wide as A4 is long: Mono asks CUPS to turn a landscape job, which then turns every
+        ' page after the first.
+        PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("A4 Yatay", 1169, 827)
         adlar.Clear() : haftalar.Clear()
         For Each r As DataRowView In New DataView(PeryodDataSet.TABLO_OGRETMEN, "", "ADI", DataViewRowState.CurrentRows)
             adlar.Add(Trim(r("ADI") & ""))

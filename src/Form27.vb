@@ -11,7 +11,9 @@ Public Class Form27
     Private Sub Form27_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TABLO_SINIFTableAdapter.Fill(Me.PeryodDataSet.TABLO_SINIF)
         Me.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.SINIF_HAFTALIK_DERS_PROGRAMI)
-        PrintDocument1.DefaultPageSettings.Landscape = True
+        ' A4 yatay, as a paper as wide as A4 is long: Mono asks CUPS to turn a landscape job, which then turns every
+        ' page after the first.
+        PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("A4 Yatay", 1169, 827)
         adlar.Clear() : haftalar.Clear()
         For Each r In PeryodDataSet.TABLO_SINIF.Rows.Cast(Of DataRow).OrderBy(Function(s) Val(s("SINIF_ADI") & "")).ThenBy(Function(s) s("SINIF_ADI") & "")
             adlar.Add(Trim(r("SINIF_ADI") & ""))

@@ -19,7 +19,7 @@ Public Class Form30
         If nerden.Text = "progmatic" Then
             Form29.DataGridView2.Rows(Val(Label6.Text)).Cells(4).Value = Join(parcalar, "+")
         End If
-        Dispose()
+        Close()
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
@@ -27,7 +27,7 @@ Public Class Form30
     End Sub
 
     Private Sub Form30_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Closed without saving: the next opening starts from the values its caller sets.
+        ' Saved or not, the next opening is a new form that starts from the values its caller sets.
         Dispose()
     End Sub
 End Class

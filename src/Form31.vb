@@ -26,10 +26,11 @@ Public Class Form31
                 Form29.DataGridView3.Rows(Val(satirno.Text)).Cells(g + 2).Value = saatler(2 * g).Value & "-" & saatler(2 * g + 1).Value
             Next
         End If
-        Dispose()
+        Close()
     End Sub
 
     Private Sub Form31_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Saved or not, the next opening is a new form that reads the row its caller names.
         Dispose()
     End Sub
 End Class

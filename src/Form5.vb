@@ -77,11 +77,11 @@ Public Class Form5
         Else
             MsgBox("DERSİNİZ BAŞARIYLA GÜNCELLENDİ", MsgBoxStyle.OkOnly, "İŞLEM BAŞARILI")
         End If
-        Dispose()
+        Close()   ' FormClosed birakir (Dispose)
     End Sub
 
     Private Sub Form5_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Kaydetmeden kapatilan form bir sonraki acilista eski degerlerle gelmesin
+        ' Kaydedilen ya da kaydetmeden kapatilan form bir sonraki acilista eski degerlerle gelmesin
         Dispose()
     End Sub
 

@@ -23,7 +23,28 @@ Public Class HaftalikOnizleme
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Sayfa(e)
+        If PrintDocument1.PrintController.IsPreview Then
+            Sayfa(e)
+            Exit Sub
+        End If
+        ' Mono's printer graphics put text and lines on different scales (points and 1/100 inch): the page is drawn on a
+        ' picture of 100 units an inch, doubled (200 dpi), and the picture is printed. Its page and margin bounds may
+        ' come turned a quarter, so they are taken from the page size and the margins.
+        Dim en As Integer = e.PageBounds.Width, boy As Integer = e.PageBounds.Height
+        If e.PageSettings.Landscape AndAlso en < boy Then en = e.PageBounds.Height : boy = e.PageBounds.Width
+        Dim k = e.PageSettings.Margins
+        Using resim As New Bitmap(en * 2, boy * 2)
+            resim.SetResolution(100, 100)
+            Using g = Graphics.FromImage(resim)
+                g.Clear(Color.White)
+                g.PageUnit = GraphicsUnit.Pixel
+                g.ScaleTransform(2, 2)
+                Dim sayfa_ As New PrintPageEventArgs(g, New Rectangle(k.Left, k.Top, en - k.Left - k.Right, boy - k.Top - k.Bottom), New Rectangle(0, 0, en, boy), e.PageSettings)
+                Sayfa(sayfa_)
+                e.HasMorePages = sayfa_.HasMorePages
+            End Using
+            e.Graphics.DrawImage(resim, 0, 0, en, boy)
+        End Using
     End Sub
 
     ''' <summary>Bir sayfayı çizer, SiraTut'u ilerletir ve sonunda SonrakiSayfa'yı çağırır.</summary>
@@ -42,11 +63,13 @@ Public Class HaftalikOnizleme
     End Sub
 
     Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
+        ' Mono's PrintPreviewControl leaves its preview controller on the document: print through the standard one.
+        PrintDocument1.PrintController = New StandardPrintController()
         PrintDocument1.Print()
     End Sub
 
     Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
-        If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then Label11_Click(sender, e)
     End Sub
 
     Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
@@ -78,13 +101,14 @@ Public Class HaftalikOnizleme
     ''' Bir öğretmenin/sınıfın haftası, haftalık tablodan (0: kimlik, 1: gün 1-5, 2..33: saat başına iki değer):
     ''' h(gün, saat) = "birinci ikinci", ters ise "ikinci birinci".
     ''' </summary>
-    Protected Function Hafta(tablo As DataTable, id As String, Optional ters As Boolean = False, Optional ayrac As String = " ") As String(,)
+    Protected Function Hafta(tablo As DataTable, id As String, Optional ters As Boolean = False) As String(,)
         Dim h(4, 15) As String
         For Each r As DataRow In tablo.Rows
-            If Trim(r(0) & "") = id AndAlso Val(r(1) & "") >= 1 AndAlso Val(r(1) & "") <= 5 Then
+            Dim gun As Integer = Val(r(1) & "")
+            If Trim(r(0) & "") = id AndAlso gun >= 1 AndAlso gun <= 5 Then
                 For i = 2 To 32 Step 2
                     Dim a As String = Trim(r(i) & ""), b As String = Trim(r(i + 1) & "")
-                    If Len(a) > 0 Then h(Val(r(1) & "") - 1, i / 2 - 1) = If(ters, b & ayrac & a, a & ayrac & b)
+                    If Len(a) > 0 Then h(gun - 1, i \ 2 - 1) = If(ters, b & " " & a, a & " " & b)
                 Next
             End If
         Next

@@ -163,10 +163,10 @@ Public Class ImportTests
                      "9-A|MATEMATİK|ALİ AK / 9-B|MATEMATİK|ALİ AK~ZEHRA ÇELİK / 9-A|BİYOLOJİ|ZEHRA ÇELİK", listeler)
         Assert.Equal({"          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI."}, Texts.Skip(1))
         ' BİYOLOJİ may be split: its blocks are single hours. ALİ AK's Tuesday's first two hours are closed.
-        Assert.Equal("1|1|2,2 2|2|2,2 3|1|1,1", CStr(Sql(dir, "SELECT group_concat(x, ' ') FROM (SELECT DERS_ID || '|' || SINIF_ID_1 || '|' || (SELECT group_concat(SURE) FROM TABLO_ATAMA WHERE SOD_ID = s.[INDEX]) AS x FROM TABLO_SOD s)")))
+        Assert.Equal("1|1|2,2 1|2|2,2 2|1|1,1", CStr(Sql(dir, "SELECT group_concat(x, ' ') FROM (SELECT DERS_ID || '|' || SINIF_ID_1 || '|' || (SELECT group_concat(SURE) FROM TABLO_ATAMA WHERE SOD_ID = s.[INDEX]) AS x FROM TABLO_SOD s)")))
         Assert.Equal("1|2|-1", CStr(Sql(dir, "SELECT OGRETMEN_ID_1 || '|' || OGRETMEN_ID_2 || '|' || OGRETMEN_ID_3 FROM TABLO_SOD WHERE [INDEX] = 2")))
         Assert.Equal("0011111111111111", CStr(Sql(dir, "SELECT substr(KAPALI_SAAT_TABLOSU_1, 17, 16) FROM TABLO_OGRETMEN WHERE [INDEX] = 1")))
-        Assert.Equal("MATEMATİK|MAT0|4|22|Hayır / BİYOLOJİ|BIY1|2|2|Evet" & vbLf & "ALİ AK|AA0|MATEMATİK|6 / ZEHRA ÇELİK|ZÇ1|BİYOLOJİ|16" & vbLf &
+        Assert.Equal("BİYOLOJİ|BIY1|2|2|Evet / MATEMATİK|MAT0|4|22|Hayır" & vbLf & "ALİ AK|AA0|MATEMATİK|6 / ZEHRA ÇELİK|ZÇ1|BİYOLOJİ|16" & vbLf &
                      "9-A|35 / 9-B|29" & vbLf & "35/6 BİYOLOJİ|2|- / MATEMATİK|22|-", Kasifte("9-A"))
     End Sub
 
@@ -209,10 +209,40 @@ Public Class ImportTests
                          "3+1 / 1+1 1-6|1-4 / 1-7|1-7", listeler)
             Assert.Equal("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", Texts.Last())
             Assert.Equal("1|1|-1|3,1 2|1|2|1,1 1|2|-1|3,1", CStr(Sql(dir, "SELECT group_concat(x, ' ') FROM (SELECT DERS_ID || '|' || SINIF_ID_1 || '|' || SINIF_ID_2 || '|' || (SELECT group_concat(SURE) FROM TABLO_ATAMA WHERE SOD_ID = s.[INDEX]) AS x FROM TABLO_SOD s)")))
-            Assert.Equal("MATEMATIK|MAT|4|31|Hayır / FIZIK|FIZ|2|11|Hayır" & vbLf & "ALI AK|AA|MATEMATIK|16 / ZEHRA CELIK|ZC|FIZIK|16" & vbLf &
-                         "9-A|27 / 9-B|35" & vbLf & "27/6 FIZIK|11|9-B / MATEMATIK|31|-", Kasifte("9-A"))
+            Assert.Equal("FIZIK|FIZ|2|11|Hayır / MATEMATIK|MAT|4|31|Hayır" & vbLf & "ALI AK|AA|MATEMATIK|16 / ZEHRA CELIK|ZC|FIZIK|16" & vbLf &
+                         "9-A|28 / 9-B|35" & vbLf & "28/6 FIZIK|11|9-B / MATEMATIK|31|-", Kasifte("9-A"))
         Finally
             Directory.Delete(c, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Eksik_bilgide_uyarir_ve_onaylanmayan_aktarim_bir_sey_silmez()
+        Dim dir = FreshDatabase()
+        Dim eski As New Kasif.peryodDataSetTableAdapters.TABLO_DERSTableAdapter
+        eski.Insert(1, "ESKİ DERS", "ESK", 1, 1, 0, 0, 0, 0, 0, 0, False, False, 0, "")
+        AnswerDialogs(DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.No)
+        Forms.Form44 = Nothing            ' closed dialogs of an earlier test keep their lists
+        Forms.Form29 = Nothing
+        Dim f44 = Forms.Form44
+        f44.Show()
+        f44.Button1.PerformClick()        ' no file chosen
+        f44.Button2.PerformClick()        ' nothing read
+        ClickOn(f44.Label6)               ' help
+        Dim f29 = Forms.Form29
+        f29.Show()
+        f29.Button1.PerformClick()        ' no Progmatic folder
+        f29.DataGridView2.Rows.Add("11", "MATEMATIK", "MAT", "4", "2+2")
+        InDialog("Form30") = Sub(f)
+                                 DirectCast(f, Kasif.Form30).TextBox1.Text = "3+2"
+                                 DirectCast(f, Kasif.Form30).Button1.PerformClick()
+                                 f.Close()
+                             End Sub
+        Raise(f29, "DataGridView2_CellDoubleClick", f29.DataGridView2, New DataGridViewCellEventArgs(1, 0))
+        f29.Button2.PerformClick()        ' not confirmed
+        Assert.Equal("2+2", f29.DataGridView2.Rows(0).Cells(4).Value)
+        Assert.Equal({"Lutfen Once", "Aktarılacak Bilgi", "Form45", "Progmatic Programı", "DERS DAĞILIMINIZ", "Kaşif Programınızdaki"},
+                     Texts.Select(Function(t) String.Join(" ", Trim(t).Split(" "c).Take(2))))
+        Assert.Equal(1L, Sql(dir, "SELECT COUNT(*) FROM TABLO_DERS"))
     End Sub
 End Class

@@ -22,6 +22,7 @@ Public Class LessonsTests
                                 f5.NumericUpDown1.Value = hds
                                 f5.TextBox3.Text = dagilim
                                 f5.Button1.PerformClick()
+                                If Not f5.IsDisposed Then f5.Close()   ' not saved: the user gives up
                             End Sub
         Forms.Form4.Button1.PerformClick()
     End Sub
@@ -32,8 +33,7 @@ Public Class LessonsTests
                                 edit(DirectCast(f, Kasif.Form5))
                                 DirectCast(f, Kasif.Form5).Button1.PerformClick()
                             End Sub
-        Forms.Form4.GetType().GetMethod("DataGridView1_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(Forms.Form4, {Forms.Form4.DataGridView1, New DataGridViewCellEventArgs(3, satir)})
+        Raise(Forms.Form4, "DataGridView1_CellDoubleClick", Forms.Form4.DataGridView1, New DataGridViewCellEventArgs(3, satir))
     End Sub
 
     <Fact>
@@ -130,7 +130,7 @@ Public Class LessonsTests
                                     If kez = 2 Then
                                         f6.DataGridView1.CurrentCell = f6.DataGridView1.Rows(1).Cells(0)   ' MATEMATİK
                                         f6.DataGridView1.Rows(1).Cells(0).Value = True
-                                        f6.K1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f6.K1, {EventArgs.Empty})
+                                        ClickOn(f6.K1)
                                         f6.Button1.PerformClick()
                                     End If
                                     f.Close()

@@ -2,7 +2,6 @@
 ' Form24's class timetables (Form25/36 and Excel), the master sheets Form26/27; all opened as Form16's buttons open
 ' them behind the licence gate.
 Imports System.IO
-Imports System.Reflection
 
 Public Class TimetableTests
 
@@ -25,7 +24,7 @@ Public Class TimetableTests
                                  Threading.Thread.Sleep(20)
                              Next
                              sonuc = o.PrintPreviewControl1.Rows & "|"
-                             GetType(Kasif.HaftalikOnizleme).GetMethod("Label11_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(o, {o, EventArgs.Empty})
+                             ClickOn(o.Label11)
                              sonuc &= o.SiraTut
                              f.Close()
                          End Sub
@@ -64,7 +63,7 @@ Public Class TimetableTests
     <Fact>
     Public Sub Ogretmen_secilmezse_yazi_acilmaz()
         Program()
-        GetType(Kasif.Form20).GetMethod("Label12_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Form20, {Forms.Form20, EventArgs.Empty})
+        ClickOn(Forms.Form20.Label12)   ' Tum Secimi KALDIR
         Forms.Form20.Button5.PerformClick()
         Assert.Equal({"Hiçbir Öğretmen Seçmemişsiniz."}, Texts)   ' and Form21 did not open
     End Sub
