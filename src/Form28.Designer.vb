@@ -45,9 +45,9 @@ Partial Class Form28
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Button1.Image = My.Resources.Resources._get
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.Location = New System.Drawing.Point(40, 48)
+        Me.Button1.Location = New System.Drawing.Point(30, 48)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(280, 43)
+        Me.Button1.Size = New System.Drawing.Size(300, 43)
         Me.Button1.TabIndex = 1
         Me.Button1.Text = "          BİLSA PROGRAMINDAN VERİ ÇEKME"
         Me.Button1.UseVisualStyleBackColor = True
@@ -58,9 +58,9 @@ Partial Class Form28
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Button2.Image = My.Resources.Resources._get
         Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button2.Location = New System.Drawing.Point(40, 101)
+        Me.Button2.Location = New System.Drawing.Point(30, 101)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(280, 43)
+        Me.Button2.Size = New System.Drawing.Size(300, 43)
         Me.Button2.TabIndex = 2
         Me.Button2.Text = "          PROGMATIC PROGRAMINDAN VERİ ÇEKME"
         Me.Button2.UseVisualStyleBackColor = True

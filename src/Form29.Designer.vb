@@ -308,35 +308,35 @@ Partial Class Form29
         '
         'DataGridViewTextBoxColumn24
         '
-        Me.DataGridViewTextBoxColumn24.HeaderText = "T1"
+        Me.DataGridViewTextBoxColumn24.HeaderText = "PT"
         Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
         Me.DataGridViewTextBoxColumn24.ReadOnly = True
         Me.DataGridViewTextBoxColumn24.Width = 60
         '
         'DataGridViewTextBoxColumn25
         '
-        Me.DataGridViewTextBoxColumn25.HeaderText = "T2"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "SL"
         Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
         Me.DataGridViewTextBoxColumn25.ReadOnly = True
         Me.DataGridViewTextBoxColumn25.Width = 60
         '
         'DataGridViewTextBoxColumn26
         '
-        Me.DataGridViewTextBoxColumn26.HeaderText = "T3"
+        Me.DataGridViewTextBoxColumn26.HeaderText = "CR"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.DataGridViewTextBoxColumn26.ReadOnly = True
         Me.DataGridViewTextBoxColumn26.Width = 60
         '
         'DataGridViewTextBoxColumn27
         '
-        Me.DataGridViewTextBoxColumn27.HeaderText = "T4"
+        Me.DataGridViewTextBoxColumn27.HeaderText = "PR"
         Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
         Me.DataGridViewTextBoxColumn27.ReadOnly = True
         Me.DataGridViewTextBoxColumn27.Width = 60
         '
         'DataGridViewTextBoxColumn28
         '
-        Me.DataGridViewTextBoxColumn28.HeaderText = "STS"
+        Me.DataGridViewTextBoxColumn28.HeaderText = "CM"
         Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
         Me.DataGridViewTextBoxColumn28.ReadOnly = True
         Me.DataGridViewTextBoxColumn28.Width = 60

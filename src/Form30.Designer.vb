@@ -37,7 +37,7 @@ Partial Class Form30
         '
         Me.Label1.Location = New System.Drawing.Point(12, 9)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(120, 23)
+        Me.Label1.Size = New System.Drawing.Size(150, 23)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "DERSİN ADI"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -47,9 +47,9 @@ Partial Class Form30
         Me.Label8.BackColor = System.Drawing.SystemColors.GradientActiveCaption
         Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Label8.Location = New System.Drawing.Point(138, 9)
+        Me.Label8.Location = New System.Drawing.Point(168, 9)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(270, 23)
+        Me.Label8.Size = New System.Drawing.Size(240, 23)
         Me.Label8.TabIndex = 1
         Me.Label8.Text = ""
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -58,7 +58,7 @@ Partial Class Form30
         '
         Me.Label3.Location = New System.Drawing.Point(12, 38)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(120, 23)
+        Me.Label3.Size = New System.Drawing.Size(150, 23)
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "HAFTALIK DERS SAATİ"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -68,7 +68,7 @@ Partial Class Form30
         Me.Label2.BackColor = System.Drawing.SystemColors.GradientActiveCaption
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Label2.Location = New System.Drawing.Point(138, 38)
+        Me.Label2.Location = New System.Drawing.Point(168, 38)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(60, 23)
         Me.Label2.TabIndex = 3
@@ -79,16 +79,16 @@ Partial Class Form30
         '
         Me.Label4.Location = New System.Drawing.Point(12, 67)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(120, 23)
+        Me.Label4.Size = New System.Drawing.Size(150, 23)
         Me.Label4.TabIndex = 4
-        Me.Label4.Text = "YENİ DAĞILIM"
+        Me.Label4.Text = "YENİ DAĞILIM (Örn: 2+2+1)"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(138, 69)
+        Me.TextBox1.Location = New System.Drawing.Point(168, 69)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(95, 20)
         Me.TextBox1.TabIndex = 5
         '
         'Button1
@@ -142,7 +142,7 @@ Partial Class Form30
         Me.MinimizeBox = False
         Me.Name = "Form30"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "DERS DAĞILIMI DÜZELTME (Örnek: 2+2+1)"
+        Me.Text = "DERS DAĞILIMI DÜZELTME"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

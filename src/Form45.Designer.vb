@@ -46,7 +46,7 @@ Partial Class Form45
         Me.Label2.Location = New System.Drawing.Point(12, 41)
         Me.Label2.Name = "Label2"
         Me.Label2.Padding = New System.Windows.Forms.Padding(5)
-        Me.Label2.Size = New System.Drawing.Size(476, 250)
+        Me.Label2.Size = New System.Drawing.Size(476, 200)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "BİLSA programı ders, sınıf, öğretmen ve atama bilgilerinizi HDP02.mdb adlı veritabanı dosyasında saklar. Bu dosya BİLSA programının kurulu olduğu klasörde bulunur." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "1- Masaüstündeki BİLSA simgesine sağ tıklayıp 'Dosya Konumunu Aç' seçeneğini seçiniz. HDP02.mdb dosyası açılan klasörde veya onun alt klasörlerindedir." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -57,7 +57,7 @@ Partial Class Form45
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(388, 300)
+        Me.Button1.Location = New System.Drawing.Point(388, 250)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 30)
         Me.Button1.TabIndex = 2
@@ -69,7 +69,7 @@ Partial Class Form45
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.ClientSize = New System.Drawing.Size(500, 342)
+        Me.ClientSize = New System.Drawing.Size(500, 292)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)

@@ -9,8 +9,8 @@
 ' - tikla3 (delete one): silinecek_id; sil_cevap TAMAM;
 ' - tikla4 (delete all): tumunu_sil_kod; tumunu_sil_cevap TAMAM;
 ' - tikla5 (password reset): account kid's password becomes ka; durum TAMAM.
-' A job without its school, or on an account it does not have, answers HATA. Every answer is the same form again,
-' holding the posted values.
+' A school not known has no accounts; a change without the school, or on an account it does not have, answers
+' HATA. Every answer is the same form again, holding the posted values.
 Imports System.Net
 Imports System.Text
 
@@ -37,14 +37,13 @@ Module OgretmenHesaplari
         Dim Hesaplar As List(Of Hesap) = If(Kurum = "", Nothing, Kurumlar(Kurum))
 
         If i.Alanlar.ContainsKey("tikla") Then
-            d("durum") = If(Hesaplar Is Nothing, "HATA", "TAMAM")
-            If Hesaplar IsNot Nothing Then
-                d("kullanici_id") = Liste(Hesaplar, Function(h) h.Id)
-                d("adi_soyadi") = Liste(Hesaplar, Function(h) h.Adi)
-                d("bransi") = Liste(Hesaplar, Function(h) h.Bransi)
-                d("tc_kimlik") = Liste(Hesaplar, Function(h) h.KullaniciAdi)
-                d("ksifre") = Liste(Hesaplar, Function(h) h.Sifre)
-            End If
+            Dim Liste As List(Of Hesap) = If(Hesaplar, New List(Of Hesap))
+            d("durum") = "TAMAM"
+            d("kullanici_id") = Birlestir(Liste, Function(h) h.Id)
+            d("adi_soyadi") = Birlestir(Liste, Function(h) h.Adi)
+            d("bransi") = Birlestir(Liste, Function(h) h.Bransi)
+            d("tc_kimlik") = Birlestir(Liste, Function(h) h.KullaniciAdi)
+            d("ksifre") = Birlestir(Liste, Function(h) h.Sifre)
         ElseIf i.Alanlar.ContainsKey("tikla2") Then
             d("kayit_cevap") = "HATA"
             Dim Idler As String() = d("gidecek_idler").Split("|"c), Adlar As String() = d("gidecek_adlar").Split("|"c)
@@ -91,7 +90,7 @@ Module OgretmenHesaplari
         Return Sayfa.Append("</form></body></html>").ToString()
     End Function
 
-    Private Function Liste(ByVal Hesaplar As List(Of Hesap), ByVal Alan As Func(Of Hesap, String)) As String
+    Private Function Birlestir(ByVal Hesaplar As List(Of Hesap), ByVal Alan As Func(Of Hesap, String)) As String
         Return If(Hesaplar.Count = 0, "-", String.Join("|", Hesaplar.Select(Alan)))
     End Function
 
