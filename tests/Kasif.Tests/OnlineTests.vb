@@ -89,8 +89,7 @@ Public Class OnlineTests
                                  f48.TextBox2.Text = "yeni1"
                                  f48.Button1.PerformClick()
                              End Sub
-        f.GetType().GetMethod("DataGridView1_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(f, {f.DataGridView1, New DataGridViewCellEventArgs(3, 0)})
+        Raise(f, "DataGridView1_CellDoubleClick", f.DataGridView1, New DataGridViewCellEventArgs(3, 0))
         Assert.Equal("veli" & Kod & "|yeni1", Sql("SELECT KULLANICI_ADI || '|' || SIFRESI FROM TABLO_OGRETMEN WHERE [INDEX] = 1"))
         Assert.Equal("veli" & Kod, f.DataGridView1.Rows(0).Cells(5).Value)
 
