@@ -281,12 +281,17 @@ Partial Public Class Form16
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
-        ' Navigate returns before the page has loaded. BEKLE runs between it and Me.Dispose, which
-        ' closes this form for good.
+        ' Navigate returns before the page has loaded. BEKLE runs between it and Me.Close, which
+        ' closes this form for good (FormClosed disposes it).
         WebBrowser1.Navigate(Sayfa_Adresi)
         BEKLE()
-        Me.Dispose()
+        Me.Close()
 
+    End Sub
+
+    Private Sub Form16_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Disposing the dialog from its own button would leave the main menu disabled under Mono.
+        Me.Dispose()
     End Sub
 
     ''' <summary>

@@ -119,7 +119,7 @@ Public Class Form47
         If bos = "HATA" Then
             MsgBox("          Öğretmen Bilgileriniz Alınmaya Çalışırken Bir Hata Oluştu. Lutfen Daha Sonra Tekrar Deneyiniz. Sorun Devam Ederse Müşteri Hizmetlerimizi Arayınız.", MsgBoxStyle.OkOnly, "ÖĞRETMENLER ALINAMADI")
             ExcelBekle.Visible = False
-            Me.Dispose()
+            Me.Close()
             Return 1
         End If
 
@@ -179,7 +179,7 @@ Public Class Form47
         Else
             MsgBox("          Internet Baglantiniz Olmadigindan Ogretmen Bilgileri Alinamiyor.", MsgBoxStyle.OkOnly, "UYARI")
             ExcelBekle.Visible = False
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -1,18 +1,8 @@
 ' Assigning lessons (issue 8): Form11/Form12 lessons to classes, Form13 lessons to teachers, Form14/Form15
 ' constraints, Form35 bulk delete.
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class AssignTests
 
-    Private Function Sql(dir As String, text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Classes 9-A and 9-B, 30 hours a week (periods 1-6, Monday to Friday), as the class screen stores them; lessons
     ' as Form5 stores them (MATEMATİK 5 hours "221", BEDEN EĞİTİMİ 2 hours "11" and splittable); two teachers.

@@ -27,6 +27,16 @@ Friend Module Harness
         Return dir
     End Function
 
+    ''' <summary>The first value that the query gives on the test's database, read directly, not through the program.</summary>
+    Public Function Sql(dir As String, text As String) As Object
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
+            c.Open()
+            Using k As New Mono.Data.Sqlite.SqliteCommand(text, c)
+                Return k.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     ''' <summary>Raises the control's Click as the user's click would (a label has no PerformClick).</summary>
     Public Sub ClickOn(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})

@@ -5,14 +5,6 @@ Imports Mono.Data.Sqlite
 
 Public Class ImportTests
 
-    Private Function Sql(dir As String, text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' A BILSA week: 7 days of 25 hours, "0" open and "1" closed.
     Private Function Hafta(ParamArray gunler As String()) As String

@@ -1,17 +1,7 @@
 ' Lessons (issue 5): Form4 lists and deletes, Form5 adds and edits, Form6 sets the open hours, Form38 colours.
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class LessonsTests
 
-    Private Function Sql(dir As String, text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Button1 of Form4 opens Form5 for a new lesson; fills and saves it.
     Private Sub YeniDers(ad As String, kisa As String, hds As Integer, dagilim As String)

@@ -2,8 +2,6 @@
 ' Button3 refuses with the licence stand-in, so each test sets Form46.okul_index_ksf and opens the forms as it would).
 ' They need the stand-in server at the "StandInServer" address (127.0.0.1:8765 here), which tests/run starts.
 ' The server keeps its accounts while it runs, so each test takes a school and user names of its own.
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class OnlineTests
 
@@ -11,22 +9,14 @@ Public Class OnlineTests
     Private dir As String
     Private ReadOnly Kod As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
-    Private Function Sql(text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Two teachers (the first with a phone), the SMS login of Form2, the school of Form16's session; Form47 opened.
     Private Function Ac(Optional kullanicilar As Boolean = False, Optional goster As Boolean = True) As Kasif.Form47
         dir = FreshDatabase()
         Forms.Form47 = Nothing   ' a dialog closed by an earlier test stays hidden, not disposed
         Call New Kasif.peryodDataSetTableAdapters.TABLO_GUNTableAdapter().Fill(New Kasif.peryodDataSet().TABLO_GUN)   ' makes the database
-        Sql("UPDATE TABLO_GUN SET SMS_KULLANICI_ADI = 'sms" & Kod & "', SMS_SIFRESI = 'gizli', SMS_GONDEREN_ADI = 'KASIF OKUL' WHERE [INDEX] = 0")
-        Sql("INSERT INTO TABLO_OGRETMEN ([INDEX], ADI, KODU, BRANSI, KULLANICI_ADI, SIFRESI, TELEFONU) VALUES " &
+        Sql(dir, "UPDATE TABLO_GUN SET SMS_KULLANICI_ADI = 'sms" & Kod & "', SMS_SIFRESI = 'gizli', SMS_GONDEREN_ADI = 'KASIF OKUL' WHERE [INDEX] = 0")
+        Sql(dir, "INSERT INTO TABLO_OGRETMEN ([INDEX], ADI, KODU, BRANSI, KULLANICI_ADI, SIFRESI, TELEFONU) VALUES " &
             "(1, 'ALİ VELİ', 'AV', 'MATEMATİK', " & If(kullanicilar, "'ali" & Kod & "', 'a1'", "NULL, NULL") & ", '5551112233'), " &
             "(2, 'AYŞE KARA', 'AK', 'FEN', " & If(kullanicilar, "'ayse" & Kod & "', 'a2'", "NULL, NULL") & ", '')")
         Forms.Form46.okul_index_ksf = "ksf-" & Kod
@@ -63,7 +53,7 @@ Public Class OnlineTests
         Answers = New Queue(Of DialogResult)({DialogResult.Yes, DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK, DialogResult.Yes})
         f.Button5.PerformClick()
         f.Button8.PerformClick()
-        Dim ad As String = CStr(Sql("SELECT KULLANICI_ADI FROM TABLO_OGRETMEN WHERE [INDEX] = 1"))
+        Dim ad As String = CStr(Sql(dir, "SELECT KULLANICI_ADI FROM TABLO_OGRETMEN WHERE [INDEX] = 1"))
         Assert.Matches("^ALIELI[0-9]+$", ad)
         f.Button1.PerformClick()
         Assert.Equal("          Sectiginiz 2 Ogretmen Online Sisteme Basariyla Kaydedildi.!", Texts(2))
@@ -90,7 +80,7 @@ Public Class OnlineTests
                                  f48.Button1.PerformClick()
                              End Sub
         Raise(f, "DataGridView1_CellDoubleClick", f.DataGridView1, New DataGridViewCellEventArgs(3, 0))
-        Assert.Equal("veli" & Kod & "|yeni1", Sql("SELECT KULLANICI_ADI || '|' || SIFRESI FROM TABLO_OGRETMEN WHERE [INDEX] = 1"))
+        Assert.Equal("veli" & Kod & "|yeni1", Sql(dir, "SELECT KULLANICI_ADI || '|' || SIFRESI FROM TABLO_OGRETMEN WHERE [INDEX] = 1"))
         Assert.Equal("veli" & Kod, f.DataGridView1.Rows(0).Cells(5).Value)
 
         ' The second teacher takes the first one's user name: the online system keeps the first and refuses her.
@@ -126,7 +116,7 @@ Public Class OnlineTests
         f49.Button1.PerformClick()
         f49.Button5.PerformClick()
         Assert.StartsWith("          Krediniz Mesajlarinizi Gondermek Icin Yeterli Degildir.", Texts.Last())
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM CARSAF_SAAT"))
+        Assert.Equal(0L, Sql(dir, "SELECT COUNT(*) FROM CARSAF_SAAT"))
 
         ' The school pays for two messages: the login text and the app text go to the teacher with a phone.
         Using w As New Net.WebClient
@@ -135,6 +125,6 @@ Public Class OnlineTests
         AnswerDialogs(DialogResult.Yes)
         f49.Button5.PerformClick()
         Assert.StartsWith("CEP TELEFONU UYGULAMA ADRESLERİ MESAJLARINIZ BASARIYLA GONDERILDI!", Texts.Last())
-        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM CARSAF_SAAT WHERE SMS_ID = 'S' AND KISI_SAYISI = 1"))
+        Assert.Equal(2L, Sql(dir, "SELECT COUNT(*) FROM CARSAF_SAAT WHERE SMS_ID = 'S' AND KISI_SAYISI = 1"))
     End Sub
 End Class

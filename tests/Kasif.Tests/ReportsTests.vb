@@ -46,7 +46,7 @@ Public Class ReportsTests
     End Function
 
     Private Sub Tikla(f As Form, ad As String)
-        f.GetType().GetMethod(ad & "_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+        Raise(f, ad & "_Click", f, EventArgs.Empty)
     End Sub
 
     Private Function Kitap(dir As String) As String

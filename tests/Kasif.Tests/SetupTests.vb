@@ -1,25 +1,14 @@
 ' Classes and setup (issue 7): Form7 classes, Form2 setup information (TABLO_GUN), Form3 period times (TABLO_SAAT).
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class SetupTests
 
-    Private Function Sql(dir As String, text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     Private Function Satir(grid As DataGridView, i As Integer) As String
         Return String.Join("|", grid.Rows(i).Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))
     End Function
 
     Private Sub CiftTikla(f As Form, satir As Integer)
-        f.GetType().GetMethod("DataGridView1_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(f, {Forms.Form7.DataGridView1, New DataGridViewCellEventArgs(1, satir)})
+        Raise(f, "DataGridView1_CellDoubleClick", Forms.Form7.DataGridView1, New DataGridViewCellEventArgs(1, satir))
     End Sub
 
     <Fact>
@@ -137,10 +126,7 @@ Public Class SetupTests
         Assert.Equal("CUMARTESİ (ETÜT)", Sql(dir, "SELECT GUN_ADI FROM TABLO_GUN WHERE [INDEX] = 5"))
 
         ' Form47 reads the login in its Load; its Shown handler goes on to the online accounts of Form46's session.
-        Try
-            Forms.Form47.Show()
-        Catch ex As Exception
-        End Try
+        Forms.Form47.Show()
         Assert.Equal("okul34|gizli|KASIF OKUL", Forms.Form47.Kullanici_Adi & "|" & Forms.Form47.Sifresi & "|" & Forms.Form47.Gonderen_Adi)
     End Sub
 End Class

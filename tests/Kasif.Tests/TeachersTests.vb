@@ -1,17 +1,7 @@
 ' Teachers (issue 6): Form9 lists and deletes, Form10 adds and edits.
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Public Class TeachersTests
 
-    Private Function Sql(dir As String, text As String) As Object
-        Using c As New SqliteConnection("Data Source=" & Path.Combine(dir, "data", "peryod.mdb"))
-            c.Open()
-            Using k As New SqliteCommand(text, c)
-                Return k.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Button1 of Form9 opens Form10 for a new teacher; fills and saves it.
     Private Sub YeniOgretmen(ad As String, kod As String, Optional unvan As RadioButton = Nothing)
@@ -51,8 +41,7 @@ Public Class TeachersTests
                                  f10.Button1.PerformClick()
                              End Sub
         grid.CurrentCell = grid.Rows(0).Cells(5)
-        Forms.Form9.GetType().GetMethod("DataGridView1_CellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-            Invoke(Forms.Form9, {grid, New DataGridViewCellEventArgs(5, 0)})
+        Raise(Forms.Form9, "DataGridView1_CellDoubleClick", grid, New DataGridViewCellEventArgs(5, 0))
         Assert.Equal("AATrueTrue", dolu)
         Assert.Equal("2", Forms.Form9.Label36.Text)
         Assert.Equal("ALİ AKSOY|2", CStr(Sql(dir, "SELECT ADI || '|' || UNVAN_ID FROM TABLO_OGRETMEN WHERE [INDEX] = 2")))
