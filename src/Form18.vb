@@ -28,8 +28,8 @@ Partial Public Class Form18
     End Sub
 
     Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
-        ' Mono's PrintPreviewControl leaves its preview controller on the document: print through the standard one.
-        PrintDocument1.PrintController = New StandardPrintController()
+        ' Mono's PrintPreviewControl leaves its preview controller on the document: print through a printer's one.
+        PrintDocument1.PrintController = New ResimYazici()
         PrintDocument1.Print()
     End Sub
 

@@ -23,28 +23,7 @@ Public Class HaftalikOnizleme
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        If PrintDocument1.PrintController.IsPreview Then
-            Sayfa(e)
-            Exit Sub
-        End If
-        ' Mono's printer graphics put text and lines on different scales (points and 1/100 inch): the page is drawn on a
-        ' picture of 100 units an inch, doubled (200 dpi), and the picture is printed. Its page and margin bounds may
-        ' come turned a quarter, so they are taken from the page size and the margins.
-        Dim en As Integer = e.PageBounds.Width, boy As Integer = e.PageBounds.Height
-        If e.PageSettings.Landscape AndAlso en < boy Then en = e.PageBounds.Height : boy = e.PageBounds.Width
-        Dim k = e.PageSettings.Margins
-        Using resim As New Bitmap(en * 2, boy * 2)
-            resim.SetResolution(100, 100)
-            Using g = Graphics.FromImage(resim)
-                g.Clear(Color.White)
-                g.PageUnit = GraphicsUnit.Pixel
-                g.ScaleTransform(2, 2)
-                Dim sayfa_ As New PrintPageEventArgs(g, New Rectangle(k.Left, k.Top, en - k.Left - k.Right, boy - k.Top - k.Bottom), New Rectangle(0, 0, en, boy), e.PageSettings)
-                Sayfa(sayfa_)
-                e.HasMorePages = sayfa_.HasMorePages
-            End Using
-            e.Graphics.DrawImage(resim, 0, 0, en, boy)
-        End Using
+        Sayfa(e)
     End Sub
 
     ''' <summary>Bir sayfayı çizer, SiraTut'u ilerletir ve sonunda SonrakiSayfa'yı çağırır.</summary>
@@ -64,7 +43,7 @@ Public Class HaftalikOnizleme
 
     Private Sub Label11_Click(sender As Object, e As EventArgs) Handles Label11.Click
         ' Mono's PrintPreviewControl leaves its preview controller on the document: print through the standard one.
-        PrintDocument1.PrintController = New StandardPrintController()
+        PrintDocument1.PrintController = New ResimYazici()
         PrintDocument1.Print()
     End Sub
 
