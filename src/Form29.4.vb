@@ -172,66 +172,14 @@ Partial Public Class Form29
             Next
             If kasif_idbul(DataGridView2, DataGridView4.Rows(a).Cells(6).Value) > 0 And Val(Mid(siniflar, 2)) > 0 Then
                 sodid = sodid + 1
-                sod_yaz(RS, sodid, kasif_idbul(DataGridView2, DataGridView4.Rows(a).Cells(6).Value), Mid(siniflar, 2), Mid(ogretmenler, 2))
+                Form44.sod_yaz(RS, sodid, kasif_idbul(DataGridView2, DataGridView4.Rows(a).Cells(6).Value), Mid(siniflar, 2), Mid(ogretmenler, 2))
                 tablo_atama_isle(sodid, Trim(DataGridView4.Rows(a).Cells(6).Value))
             End If
         Next
-        atama_yaz(DB)
+        Form44.atama_yaz(DB, tabloatamatut)
         DB.Close()
         MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
     End Sub
-
-    ''' <summary>
-    ''' One TABLO_SOD row as Form11 writes one: the "~"-joined class ids go to SINIF_ID_1..10 and the teacher ids to
-    ''' OGRETMEN_ID_1..10, -1 marking an empty slot.
-    ''' </summary>
-    Function sod_yaz(ByVal RS As DAO.Recordset, ByVal sodid As Integer, ByVal dersid As String, ByVal siniflar As String, ByVal ogretmenler As String)
-        Dim s() As String = Split(siniflar, "~")
-        Dim o() As String = Split(ogretmenler, "~")
-        Dim c, adet As Integer
-        RS.AddNew()
-        RS.Fields("INDEX").Value = sodid
-        RS.Fields("SINIF_ID").Value = 0
-        RS.Fields("OGRETMEN_ID").Value = 0
-        RS.Fields("DERS_ID").Value = Val(dersid)
-        RS.Fields("HAFTA_NO").Value = 0
-        adet = 0
-        For c = 1 To 10
-            RS.Fields("OGRETMEN_ID_" & c).Value = If(c <= o.Length AndAlso Val(o(c - 1)) > 0, Val(o(c - 1)), -1)
-            If RS.Fields("OGRETMEN_ID_" & c).Value > 0 Then adet = adet + 1
-        Next
-        RS.Fields("OGRETMEN_SAYISI").Value = Math.Max(adet, 1)
-        adet = 0
-        For c = 1 To 10
-            RS.Fields("SINIF_ID_" & c).Value = If(c <= s.Length AndAlso Val(s(c - 1)) > 0, Val(s(c - 1)), -1)
-            If RS.Fields("SINIF_ID_" & c).Value > 0 Then adet = adet + 1
-        Next
-        RS.Fields("SINIF_SAYISI").Value = adet
-        RS.Update(1, False)
-        Return 1
-    End Function
-
-    ''' <summary>
-    ''' The blocks tablo_atama_isle gathered in tabloatamatut (INDEX, SOD_ID, SURE) into TABLO_ATAMA, not yet placed,
-    ''' as Form11 writes them.
-    ''' </summary>
-    Function atama_yaz(ByVal DB As DAO.Database)
-        Dim RS As DAO.Recordset = DB.OpenRecordset("TABLO_ATAMA")
-        For i = 0 To tabloatamatut.Rows.Count - 1
-            RS.AddNew()
-            RS.Fields("INDEX").Value = Val(tabloatamatut.Rows(i).Cells(0).Value)
-            RS.Fields("SOD_ID").Value = Val(tabloatamatut.Rows(i).Cells(1).Value)
-            RS.Fields("HAFTA_NO").Value = 0
-            RS.Fields("SURE").Value = Val(tabloatamatut.Rows(i).Cells(2).Value)
-            RS.Fields("GUN_ID").Value = -1
-            RS.Fields("SAAT_ID").Value = -1
-            RS.Fields("YERLESTIMI").Value = False
-            RS.Fields("CAKILDIMI").Value = False
-            RS.Update(1, False)
-        Next
-        Return 1
-    End Function
-
 
     Private Sub DataGridView2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellDoubleClick
 

@@ -601,7 +601,7 @@ Partial Public Class Form44
                 tablo_atama_isle(sodid, Trim(DataGridView4.Rows(a).Cells(6).Value))
             End If
         Next
-        atama_yaz(DB)
+        atama_yaz(DB, tabloatamatut)
         DB.Close()
         MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
     End Sub
@@ -610,7 +610,7 @@ Partial Public Class Form44
     ''' One TABLO_SOD row as Form11 writes one: the "~"-joined class ids go to SINIF_ID_1..10 and the teacher ids to
     ''' OGRETMEN_ID_1..10, -1 marking an empty slot.
     ''' </summary>
-    Function sod_yaz(ByVal RS As DAO.Recordset, ByVal sodid As Integer, ByVal dersid As String, ByVal siniflar As String, ByVal ogretmenler As String)
+    Shared Function sod_yaz(ByVal RS As DAO.Recordset, ByVal sodid As Integer, ByVal dersid As String, ByVal siniflar As String, ByVal ogretmenler As String)
         Dim s() As String = Split(siniflar, "~")
         Dim o() As String = Split(ogretmenler, "~")
         Dim c, adet As Integer
@@ -640,7 +640,7 @@ Partial Public Class Form44
     ''' The blocks tablo_atama_isle gathered in tabloatamatut (INDEX, SOD_ID, SURE) into TABLO_ATAMA, not yet placed,
     ''' as Form11 writes them.
     ''' </summary>
-    Function atama_yaz(ByVal DB As DAO.Database)
+    Shared Function atama_yaz(ByVal DB As DAO.Database, ByVal tabloatamatut As DataGridView)
         Dim RS As DAO.Recordset = DB.OpenRecordset("TABLO_ATAMA")
         For i = 0 To tabloatamatut.Rows.Count - 1
             RS.AddNew()
