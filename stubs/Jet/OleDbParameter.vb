@@ -32,22 +32,9 @@ Namespace Global.System.Data.OleDb
 
     ' The types of Access table columns.
     Public Enum OleDbType
-        SmallInt = 2
         [Integer] = 3
-        [Single] = 4
-        [Double] = 5
-        Currency = 6
-        [Date] = 7
         [Boolean] = 11
-        UnsignedTinyInt = 17
-        Guid = 72
-        Binary = 128
         WChar = 130
-        Numeric = 131
-        VarWChar = 202
-        LongVarWChar = 203
-        VarBinary = 204
-        LongVarBinary = 205
     End Enum
 
 End Namespace
