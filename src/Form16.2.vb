@@ -10,6 +10,7 @@ Partial Public Class Form16
         Me.SINIF_HAFTALIK_DERS_PROGRAMITableAdapter.Fill(Me.PeryodDataSet.SINIF_HAFTALIK_DERS_PROGRAMI)
         Me.TABLO_DERSTableAdapter.Fill(Me.PeryodDataSet.TABLO_DERS)
         Label68.Text = Form1.Label68.Text
+        If IO.File.Exists(IO.Path.Combine(Environment.CurrentDirectory, "logo.jpg")) Then PictureBox1.ImageLocation = IO.Path.Combine(Environment.CurrentDirectory, "logo.jpg")
         Call Lisans_Ekrani_Kapat()
     End Sub
 

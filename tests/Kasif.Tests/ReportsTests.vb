@@ -73,6 +73,22 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub Kaydedilen_logo_raporlar_menusu_acilinca_gorunur()
+        Dim dir = FreshDatabase()
+        Using b As New Drawing.Bitmap(8, 6)
+            b.Save(Path.Combine(dir, "logo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        AnswerDialogs()
+        Dim boyut As String = Nothing
+        InDialog("Form16") = Sub(f)
+                                 boyut = DirectCast(f, Kasif.Form16).PictureBox1.Image?.Width.ToString()
+                                 f.Close()
+                             End Sub
+        Tikla(Forms.Form1, "Label10")
+        Assert.Equal("8", boyut)
+    End Sub
+
+    <Fact>
     Public Sub Ogretmenlerin_verdigi_dersler_onizlenir_yazdirilir_ve_excele_aktarilir()
         Dim dir = FreshDatabase()
         Okul(dir, {1, 1, 1}, {2, 1, 2}, {1, 2, 1})
