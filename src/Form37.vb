@@ -59,6 +59,7 @@ Public Class Form37
             If b.Cakili AndAlso b.Gun >= 0 AndAlso b.Gun < GUN_SAYISI AndAlso b.Saat >= 0 AndAlso b.Saat + b.Sure <= SAAT_SAYISI Then
                 yerlestir(b, b.Gun, b.Saat)
             Else
+                b.Gun = -1 : b.Saat = -1   ' searched from unplaced, so that a block left out stays -1
                 sira.Add(b)
             End If
         Next

@@ -149,6 +149,24 @@ Public Class Form37Tests
     End Sub
 
     <Fact>
+    Public Sub Yeniden_olusturulan_programda_sigmayan_blok_eski_yerine_konmaz()
+        FreshDatabase()
+        Ekle("TABLO_DERS", "INDEX", 1, "DERS_KISA_ADI", "MAT")
+        Ekle("TABLO_DERS", "INDEX", 2, "DERS_KISA_ADI", "FİZ")
+        Sinif(1, "9-A", 1, 2)
+        Ekle("TABLO_OGRETMEN", "INDEX", 1, "KODU", "AY")
+        Ekle("TABLO_OGRETMEN", "INDEX", 2, "KODU", "BK")
+        Ders(1, 1, {1}, {1}, 1, 1, 1, 1, 1, 1, 1, 1)
+        Olustur()
+        Ders(2, 2, {1}, {1, 2}, 1, 1, 1, 1)   ' 12 hours for the class's 10, the new blocks tried first
+
+        Olustur()
+
+        Dim yerlesen = Yerlesim().Count
+        Assert.Equal("YERLEŞTİRİLEN BLOK SAYISI : " & yerlesen & " / 12", Forms.Form37.Label2.Text)
+    End Sub
+
+    <Fact>
     Public Sub Cakili_blok_yerinde_kalir_ve_program_yeniden_olusturulabilir()
         FreshDatabase()
         Ekle("TABLO_DERS", "INDEX", 1, "DERS_KISA_ADI", "MAT")
