@@ -101,6 +101,43 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
+    Public Sub Kullanici_adi_olmayan_yeni_ogretmen_once_eksik_bilgi_alir_sonra_Form48_ile_kaydedilir()
+        dir = FreshDatabase()
+        Forms.Form47 = Nothing
+        AnswerDialogs()
+        InDialog("Form10") = Sub(d)
+                                 Dim f10 = DirectCast(d, Kasif.Form10)
+                                 f10.TextBox1.Text = "ZEHRA CELIK"
+                                 f10.TextBox2.Text = "FEN"
+                                 f10.TextBox3.Text = "ZC"
+                                 f10.RadioButton3.Checked = True
+                                 f10.RadioButton8.Checked = True
+                                 f10.Button1.PerformClick()
+                             End Sub
+        Forms.Form9.Show()
+        Forms.Form9.Button1.PerformClick()
+        Forms.Form46.okul_index_ksf = "ksf-" & Kod
+        Dim f = Forms.Form47
+        f.Show()
+        Application.DoEvents()
+        f.DataGridView1.Rows(0).Cells(0).Value = True
+        f.Button1.PerformClick()
+        Assert.StartsWith("          Online Sisteme Aktarmak İstediğiniz Öğretmenler Arasında Kullanıcı Adı Olmayan", Texts.Last())
+
+        InDialog("Form48") = Sub(d)
+                                 Dim f48 = DirectCast(d, Kasif.Form48)
+                                 f48.TextBox1.Text = "zehra" & Kod
+                                 f48.TextBox2.Text = "z1"
+                                 f48.Button1.PerformClick()
+                             End Sub
+        Raise(f, "DataGridView1_CellDoubleClick", f.DataGridView1, New DataGridViewCellEventArgs(3, 0))
+        Answers = New Queue(Of DialogResult)({DialogResult.Yes})
+        f.DataGridView1.Rows(0).Cells(0).Value = True
+        f.Button1.PerformClick()
+        Assert.Equal("ksf-" & Kod & "-ZC|ZEHRA CELIK|FEN|zehra" & Kod & "|z1", Online(f, 0))
+    End Sub
+
+    <Fact>
     Public Sub Form49_kredi_yokken_gondermez_kredi_yuklenince_gonderir_ve_kaydeder()
         Dim f = Ac(kullanicilar:=True)
         Answers = New Queue(Of DialogResult)({DialogResult.Yes})
