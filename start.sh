@@ -3,8 +3,10 @@
 # "StandInServer" of src/app.config), in the background and stopped when this script ends; then the program from
 # its output folder, with MONO_IOMAP=all, under xvfb-run when there is no display.
 # Builds nothing: build first with `dotnet build src/Kasif.vbproj && dotnet build stubs/Server`.
+# Its arguments go to the stand-in server: `./start.sh 8765 hesapsiz` starts it knowing no account for any computer
+# code, so the program opens its registration panel (the registration is refused).
 cd "$(dirname "$0")" || exit 1
-mono stubs/Server/bin/Debug/net48/Server.exe &
+mono stubs/Server/bin/Debug/net48/Server.exe "$@" &
 SERVER=$!
 trap 'kill $SERVER 2>/dev/null' EXIT
 trap 'exit 1' INT TERM

@@ -2,7 +2,8 @@
 ' one form whose fields the program fills and whose answer fields it reads by id. It always refuses:
 ' - opening check (button "tikla"): the account is known but has no licence days (hesap_varmi EH, aktifmi E,
 '   kalan_gun 0, hata and mesaj empty), the demo allowance is used up (sayacc counts the openings of this
-'   computer code, sayaccs 0), no SMS licence (kasiften_sms H);
+'   computer code, sayaccs 0), no SMS licence (kasiften_sms H); with Hesapsiz (the server started with "hesapsiz" after
+'   the port, or a test's call of /hesapsiz?Hesapsiz=E, H undoing it) no computer code has an account: hesap_varmi H;
 ' - message delete ("mesajsil"): there are no messages; msc answers TAMAM;
 ' - registration ("panelden_kayit"): kay_cev HATA.
 ' Every answer is the same form again, holding the posted values, so the program can go on with it.
@@ -19,6 +20,12 @@ Module LisansPaneli
 
     ' Opening checks counted per computer code while the server runs.
     Private ReadOnly Acilislar As New Dictionary(Of String, Integer)
+    Public Hesapsiz As Boolean
+
+    Public Function HesapsizAyarla(ByVal i As Istek) As String
+        Hesapsiz = i.Alan("Hesapsiz") = "E"
+        Return "TAMAM"
+    End Function
 
     Public Function Isle(ByVal i As Istek) As String
         Dim Degerler As New Dictionary(Of String, String)
@@ -28,7 +35,7 @@ Module LisansPaneli
         If i.Alanlar.ContainsKey("tikla") Then
             Dim Kod As String = i.Alan("kodu")
             Acilislar(Kod) = If(Acilislar.ContainsKey(Kod), Acilislar(Kod), 0) + 1
-            Degerler("hesap_varmi") = "EH"
+            Degerler("hesap_varmi") = If(Hesapsiz, "H", "EH")
             Degerler("aktifmi") = "E"
             Degerler("mesaj") = ""
             Degerler("hata") = ""

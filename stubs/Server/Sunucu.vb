@@ -1,5 +1,6 @@
 ' Stand-in for the outside servers the program talks to (the maker's licence panel now; see Sayfalar below).
-' An HttpListener on 127.0.0.1, port from the first argument or 8765 (the "StandInServer" setting of src/app.config).
+' An HttpListener on 127.0.0.1, port from the first argument or 8765 (the "StandInServer" setting of src/app.config);
+' "hesapsiz" as the second argument: the licence panel knows no account (see LisansPaneli).
 ' The program's WebBrowser stand-in sends http(s)://host/path here as /host/path; a page is found by its path
 ' with or without the host in front, one handler per path. Nothing leaves the machine.
 Imports System.IO
@@ -29,11 +30,13 @@ Module Sunucu
         {"/sorgu_ogretmen_senk_kasif.php", AddressOf OgretmenHesaplari.Isle},
         {"/json/syncreply/GetCredit", AddressOf SmsGecidi.KrediSorgula},
         {"/json/syncreply/SendInstantSms", AddressOf SmsGecidi.Gonder},
-        {"/sms_kredi_yukle", AddressOf SmsGecidi.KrediYukle}
+        {"/sms_kredi_yukle", AddressOf SmsGecidi.KrediYukle},
+        {"/hesapsiz", AddressOf LisansPaneli.HesapsizAyarla}
     }
 
     Sub Main(ByVal args As String())
         Dim Port As Integer = If(args.Length > 0, CInt(args(0)), 8765)
+        LisansPaneli.Hesapsiz = args.Length > 1 AndAlso args(1) = "hesapsiz"
         Dim Dinleyici As New HttpListener
         Dinleyici.Prefixes.Add("http://127.0.0.1:" & Port & "/")
         Dinleyici.Start()

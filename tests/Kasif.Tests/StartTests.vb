@@ -1,5 +1,5 @@
 ' The start: Form1's licence check against the stand-in licence server (which always refuses), the main menu in
-' unlicensed mode, the demo-limited item and the registration panel's own checks.
+' unlicensed mode, the demo-limited item and, when the server knows no account, the registration panel's own checks.
 Public Class StartTests
     <Fact>
     Public Sub Start_runs_the_licence_check_and_leaves_the_program_unlicensed()
@@ -22,8 +22,15 @@ Public Class StartTests
         FreshDatabase()
         AnswerDialogs()
         Dim f = Forms.Form1
-        f.Show()
-        f.Panel6.Visible = True
+        Using w As New Net.WebClient
+            w.DownloadString("http://127.0.0.1:8765/hesapsiz?Hesapsiz=E")   ' the licence panel knows no account
+            Try
+                f.Show()
+            Finally
+                w.DownloadString("http://127.0.0.1:8765/hesapsiz?Hesapsiz=H")
+            End Try
+        End Using
+        Assert.True(f.Panel6.Visible)
         f.TextBox2.Text = " "
         f.Button4.PerformClick()
         Assert.Equal({"Okul Kodu Bilgisi Boş Bırakılamaz."}, Texts)
