@@ -57,6 +57,7 @@ Devam:
             For i = 0 To DataGridView4.Rows.Count - 1
                 ' Matching is by course code, and only the first match is removed.
                 If DataGridView4.Rows(i).Cells(0).Value = dersi Then
+                    DataGridView4.CurrentCell = Nothing   ' Mono scrolls the hidden grid to a new current row, at -1
                     DataGridView4.Rows.RemoveAt(i)
                     Exit For
                 End If

@@ -255,6 +255,13 @@ Public Class Form6
             Next
         Next
     End Sub
+    ''' <summary>
+    ''' Mono's DataGridView does not repaint when only a cell's Style.BackColor changes: the grid is redrawn after the
+    ''' day and whole-table clicks above.
+    ''' </summary>
+    Private Sub TABLO_Yenile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles K1.Click, K2.Click, K3.Click, K4.Click, K5.Click, K6.Click, K7.Click, A1.Click, A2.Click, A3.Click, A4.Click, A5.Click, A6.Click, A7.Click, Label21.Click, Label22.Click
+        TABLO.Invalidate()
+    End Sub
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView1.Columns.Item(1).Visible = False
         BeklePanel.Visible = False

@@ -150,6 +150,25 @@ Public Class AssignTests
     End Sub
 
     <Fact>
+    Public Sub Havuza_ilk_eklenen_ders_ogretmene_verilir()
+        Dim dir = Veriler()
+        Call New Kasif.peryodDataSetTableAdapters.TABLO_DERSTableAdapter().Insert(3, "TÜRKÇE", "TÜR", 4, 2, 2, 0, 0, 0, 0, 0, False, False, -1, "")
+        Forms.Form11.Show()
+        For Each sinif In {"9-A", "9-B"}
+            SinifSec(Forms.Form11, sinif)
+            Ata(Forms.Form11, "MATEMATİK")
+            Ata(Forms.Form11, "BEDEN EĞİTİMİ")
+            Ata(Forms.Form11, "TÜRKÇE")
+        Next
+        Forms.Form13 = Nothing   ' a dialog closed by an earlier test stays hidden, not disposed
+        Dim f = Forms.Form13
+        f.Show()
+        Raise(f, "DataGridView2_CellMouseDoubleClick", Nothing, CiftTik(Satir(f.DataGridView2, 7, "MATEMATİK")))
+        Assert.Equal(5, f.DataGridView4.Rows.Count)
+        Assert.Equal(1L, Sql(dir, "SELECT COUNT(*) FROM TABLO_SOD WHERE OGRETMEN_ID_1 = 1"))
+    End Sub
+
+    <Fact>
     Public Sub Kapatilip_acilan_ekran_bastan_yuklenir()
         Veriler()
         Dim yazi As String = Nothing

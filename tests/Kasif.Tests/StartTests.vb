@@ -38,4 +38,25 @@ Public Class StartTests
         f.Button4.PerformClick()
         Assert.Contains("Hatalı Girdiniz", Texts.Last())
     End Sub
+
+    <Fact>
+    Public Sub Web_baglantisi_ve_yardim_videosu_varsayilan_uygulamaya_verilir()
+        Dim dir = FreshDatabase()
+        Dim kayit = IO.Path.Combine(dir, "acilan.txt")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & kayit & "'" & vbLf)
+        Shell("chmod +x " & IO.Path.Combine(dir, "xdg-open"), , True)
+        Dim yol = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & yol)
+        Try
+            Raise(Forms.Form1, "LinkLabel1_LinkClicked", Forms.Form1.LinkLabel1, New LinkLabelLinkClickedEventArgs(Nothing))
+            ClickOn(Forms.Form9.Label38)
+            For i = 1 To 50
+                If IO.File.Exists(kayit) AndAlso IO.File.ReadAllLines(kayit).Length = 2 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", yol)
+        End Try
+        Assert.Equal({"http://www.yardimvideo.example/videolar/ogretmenler.mp4", "https://www.evrivex.example/"}, IO.File.ReadAllLines(kayit).OrderBy(Function(s) s))
+    End Sub
 End Class
