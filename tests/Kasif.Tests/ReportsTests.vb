@@ -81,7 +81,12 @@ Public Class ReportsTests
         AnswerDialogs()
         Dim boyut As String = Nothing
         InDialog("Form16") = Sub(f)
-                                 boyut = DirectCast(f, Kasif.Form16).PictureBox1.Image?.Width.ToString()
+                                 Dim resim = DirectCast(f, Kasif.Form16).PictureBox1
+                                 Dim son = Now.AddSeconds(10)
+                                 While (resim.Image Is Nothing OrElse resim.Image Is resim.InitialImage) AndAlso Now < son
+                                     Application.DoEvents()
+                                 End While
+                                 boyut = resim.Image?.Width.ToString()
                                  f.Close()
                              End Sub
         Tikla(Forms.Form1, "Label10")
