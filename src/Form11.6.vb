@@ -11,8 +11,8 @@ Partial Public Class Form11
     Private Sub DataGridView4_SortCompare(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewSortCompareEventArgs) Handles DataGridView4.SortCompare
         Dim ch1() As Char
         Dim ch2() As Char
-        ch1 = e.CellValue1.ToString.ToCharArray
-        ch2 = e.CellValue2.ToString.ToCharArray
+        ch1 = Convert.ToString(e.CellValue1).ToCharArray
+        ch2 = Convert.ToString(e.CellValue2).ToCharArray
         Dim ch3, ch4 As Char
         Dim sayi1, sayi2 As Integer
         Dim str1, str2 As String
