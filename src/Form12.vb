@@ -24,7 +24,7 @@ Public Class Form12
         sinif3 = Form11.TABLO_SODDataGridView.Rows(0).Cells(25).Value
         sinif2 = Form11.TABLO_SODDataGridView.Rows(0).Cells(26).Value
         ' "-1" marks a free slot, and only the first in column order is filled. With none free,
-        ' the slots stay the same but the count still rises.
+        ' the slots and the count stay the same.
         If sinif1 = "-1" Then
             sinif1 = Form11.secilisinifkodu
         ElseIf sinif10 = "-1" Then
@@ -45,6 +45,8 @@ Public Class Form12
             sinif3 = Form11.secilisinifkodu
         ElseIf sinif2 = "-1" Then
             sinif2 = Form11.secilisinifkodu
+        Else
+            sinifsayisi = DataGridView3.Rows(satir).Cells(1).Value
         End If
         ' Arguments follow column order; every slot must hold an integer or CInt throws.
         Form11.TABLO_SODTableAdapter.sinif_guncelle(CInt(sinif1), CInt(sinif10), CInt(sinif9), CInt(sinif8), CInt(sinif7), CInt(sinif6), CInt(sinif5), CInt(sinif4), CInt(sinif3), CInt(sinif2), CInt(sinifsayisi), DataGridView3.Rows(satir).Cells(0).Value)
