@@ -32,7 +32,7 @@ Partial Public Class Form13
 
 
         ' "-1" marks an empty slot. Only the first empty slot takes the teacher. If all ten are
-        ' filled, nothing changes and the same codes are written back.
+        ' filled, nothing is saved and the row stays in the unassigned list.
         If ogretmen1 = "-1" Then ogretmen1 = seciliogretmenkodu : GoTo Devam
         If ogretmen2 = "-1" Then ogretmen2 = seciliogretmenkodu : GoTo Devam
         If ogretmen3 = "-1" Then ogretmen3 = seciliogretmenkodu : GoTo Devam
@@ -43,6 +43,7 @@ Partial Public Class Form13
         If ogretmen8 = "-1" Then ogretmen8 = seciliogretmenkodu : GoTo Devam
         If ogretmen9 = "-1" Then ogretmen9 = seciliogretmenkodu : GoTo Devam
         If ogretmen10 = "-1" Then ogretmen10 = seciliogretmenkodu : GoTo Devam
+        Return 1
 Devam:
         ' CInt needs every slot to hold integer text, including the "-1" markers.
         Me.TABLO_SODTableAdapter.ogretmen_atama_guncelle(CInt(ogretmen1), CInt(ogretmen2), CInt(ogretmen3), CInt(ogretmen4), CInt(ogretmen5), CInt(ogretmen6), CInt(ogretmen7), CInt(ogretmen8), CInt(ogretmen9), CInt(ogretmen10), dersi)
@@ -247,6 +248,7 @@ Devam:
     ''' </summary>
     Private Sub DataGridView2_CellMouseDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseDoubleClick
         If e.RowIndex > -1 Then
+            If seciliogretmenkodu = "" Then MsgBox("HİÇBİR ÖĞRETMEN SEÇMEMİŞSİNİZ. LÜTFEN ÖNCE DERS ATAMASI YAPACAĞINIZ BİR ÖĞRETMEN SEÇİNİZ.", MsgBoxStyle.OkOnly, "UYARI") : Exit Sub
             dersi_ogretmene_ata(e.RowIndex)
         End If
     End Sub
