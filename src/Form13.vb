@@ -215,8 +215,8 @@ Partial Public Class Form13
                 ders_ad_hds_bul(ders_id)
                 DataGridView1.Rows.Add(sod_kodu, ogretmen1, ogretmen2, ogretmen3, ogretmen4, ogretmen5, sinif_bilgisi, bulunan_ders_adi, bulunan_ders_hds, yanogr, caligunsayisi1, caligunsayisi2, caligunsayisi3, caligunsayisi4, caligunsayisi5)
                 ' The HDS text is converted to a number here. An unknown ders_id leaves it empty,
-                ' and empty text does not convert.
-                hds_top = hds_top + bulunan_ders_hds
+                ' which counts as 0.
+                hds_top = hds_top + Val(bulunan_ders_hds)
             Next
             ' Column 7 is the lesson name.
             DataGridView1.Sort(DataGridView1.Columns(7), System.ComponentModel.ListSortDirection.Ascending)
@@ -320,7 +320,7 @@ Partial Public Class Form13
                     DataGridView2.Rows.Add(sod_kodu, ogretmen1, ogretmen2, ogretmen3, ogretmen4, ogretmen5, sinif_bilgisi, bulunan_ders_adi, bulunan_ders_hds, yanogr, caligunsayisi1, caligunsayisi2, caligunsayisi3, caligunsayisi4, caligunsayisi5)
                     ' DataGridView4 receives exactly the rows added to DataGridView2.
                     DataGridView4.Rows.Add(sod_kodu, ogretmen1, ogretmen2, ogretmen3, ogretmen4, ogretmen5, sinif_bilgisi, bulunan_ders_adi, bulunan_ders_hds, yanogr, caligunsayisi1, caligunsayisi2, caligunsayisi3, caligunsayisi4, caligunsayisi5)
-                    hds_top2 = hds_top2 + bulunan_ders_hds
+                    hds_top2 = hds_top2 + Val(bulunan_ders_hds)
                 End If
             Next
             DataGridView2.Sort(DataGridView2.Columns(7), System.ComponentModel.ListSortDirection.Ascending)
