@@ -130,7 +130,7 @@ Partial Public Class Form18
                 UnvanAdi = "Müdür"
             End If
 
-            solY = Convert.ToSingle(e.PageBounds.Width / 2 - e.Graphics.MeasureString("ÖĞRETMENLERİN VERDİĞİ DERSLER", Normal).Width / 2)
+            solY = Convert.ToSingle(e.PageBounds.Width / 2 - e.Graphics.MeasureString("ÖĞRETMENLERİN VERDİĞİ DERSLER", NormalBaslik).Width / 2)
 
             e.Graphics.DrawString("ÖĞRETMENLERİN VERDİĞİ DERSLER", NormalBaslik, myBrush, solY, Yms)
 
@@ -248,6 +248,12 @@ Partial Public Class Form18
                 e.HasMorePages = False
             End If
         End With
+
+        SagUst.Dispose()
+        SagUstBaslik.Dispose()
+        Normal.Dispose()
+        NormalBaslik.Dispose()
+        myBrush.Dispose()
 
     End Sub
 
