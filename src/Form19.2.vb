@@ -40,7 +40,7 @@ Partial Public Class Form19
         sira2 = 100
         sinifadi = Trim(DataGridView2.Rows(SiraTut).Cells(0).Value)
         Dim sayfaOrtasi As Double = e.PageBounds.Width / 2
-        mySize = e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", answerFont)
+        mySize = e.Graphics.MeasureString("SINIFLARIN ALDIĞI DERSLER", answerFont1)
 
         ' Center the string on the page
         bas_spc = Convert.ToSingle(sayfaOrtasi - (mySize.Width / 2))
@@ -125,6 +125,12 @@ Partial Public Class Form19
             PrintPreviewControl1.Rows = SayfaNo
             e.HasMorePages = False
         End If
+
+        replyFont.Dispose()
+        categoryFont.Dispose()
+        answerFont.Dispose()
+        answerFont1.Dispose()
+        AnswerBrush.Dispose()
 
     End Sub
 
