@@ -60,6 +60,7 @@ Partial Public Class Form20
         BeklePanel.Visible = True
         BeklePanel.Refresh()
         xlsApp = CreateObject("Excel.Application")
+        Try
         xlsBook = xlsApp.Workbooks.Add
         xlsSheet = xlsBook.Worksheets(1)
         With xlsSheet.PageSetup
@@ -340,6 +341,12 @@ Partial Public Class Form20
         BeklePanel.Visible = False
         ' Excel is shown only at the end, and the workbook is left unsaved for the user.
         xlsApp.Visible = True
+        Catch
+            BeklePanel.Visible = False
+            xlsApp.DisplayAlerts = False
+            xlsApp.Quit()
+            Throw
+        End Try
         GC.Collect()
     End Sub
 

@@ -60,6 +60,12 @@ Namespace Global.Excel
             End Set
         End Property
 
+        ' An unsaved workbook is dropped without asking, so Quit only discards it.
+        Public Property DisplayAlerts As Boolean = True
+
+        Public Sub Quit()
+        End Sub
+
     End Class
 
     Public Class Workbooks
