@@ -88,7 +88,7 @@ Partial Public Class Form20
         ' hi and hs are filled only when the hour table has exactly 64 rows. The table is read as
         ' four blocks of 16. Rows 0-15 are paired with rows 16-31 into hi, and rows 32-47 with
         ' rows 48-63 into hs, so row n of each grid holds row n of one block and row n of the
-        ' next. The loops below read rows 15 down to 0 of both grids.
+        ' next. When filled, the loops below read rows 15 down to 0 of both grids.
         If TABLO_SAATDataGridView.Rows.Count = 64 Then 'okutulan dersler...
             hi.Rows.Add(TABLO_SAATDataGridView.Rows(0).Cells(1).Value, TABLO_SAATDataGridView.Rows(16).Cells(1).Value)
             hi.Rows.Add(TABLO_SAATDataGridView.Rows(1).Cells(1).Value, TABLO_SAATDataGridView.Rows(17).Cells(1).Value)
@@ -126,9 +126,9 @@ Partial Public Class Form20
         End If
         'saat...
         ' saat ve dakika "00:00" kalmışsa bunu azalt... bu saati okumuyoruz...
-        DH = 16 : DI = 16
+        If TABLO_SAATDataGridView.Rows.Count = 64 Then DH = 16 : DI = 16 Else DH = 0 : DI = 0
         'sabah saati...
-        For H1 = 15 To 0 Step -1
+        For H1 = DH - 1 To 0 Step -1
             HV_gun = Trim(hi.Rows(H1).Cells(0).Value)
             H_saat = Trim(hi.Rows(H1).Cells(1).Value)
             If (HV_gun = "00:00" Or HV_gun = ":") And (H_saat = "00:00" Or H_saat = ":") Then
@@ -138,7 +138,7 @@ Partial Public Class Form20
             End If
         Next
         'akşam saati...
-        For H2 = 15 To 0 Step -1
+        For H2 = DI - 1 To 0 Step -1
             HV_gun = Trim(hs.Rows(H2).Cells(0).Value)
             H_saat = Trim(hs.Rows(H2).Cells(1).Value)
             If (HV_gun = "00:00" Or HV_gun = ":") And (H_saat = "00:00" Or H_saat = ":") Then
