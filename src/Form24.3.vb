@@ -58,6 +58,7 @@ Partial Public Class Form24
         ii = Trim(TextBox4.Text)
 
         Sheetapp = CreateObject("Excel.Application")
+        Try
         wbBook = Sheetapp.Workbooks.Add
         wsSheet = wbBook.Worksheets(1)
         wsSheet.PageSetup.TopMargin = 5
@@ -117,10 +118,10 @@ Partial Public Class Form24
             sinif_adi = Trim(DataGridView1.Rows(j).Cells(1).Value)
             i_sinifSatiri = Trim(DataGridView1.Rows(j).Cells(0).Value)
 
-            ' Me.Top serves as this class's lesson-hour counter. It is reset here, incremented
+            ' ders_saati serves as this class's lesson-hour counter. It is reset here, incremented
             ' once per filled slot below, and written out as the total, so it must not be touched
             ' anywhere else inside the loop.
-            Me.Top = 0
+            Dim ders_saati As Integer = 0
 
             ' Each header line is merged across columns A-N, the width of the printed page.
             Sheetapp.Cells(satir_kacinci, 1).Value = "T.C."
@@ -172,7 +173,7 @@ Partial Public Class Form24
                             ' key without "|" makes istr(1) throw.
                             Detay_Icin_Tabloya_Dagit(strDers & "|" & strStr)
 
-                            Me.Top = Me.Top + 1
+                            ders_saati = ders_saati + 1
 
                             If i = 28 Then
                                 _cuma = True
@@ -193,7 +194,7 @@ Partial Public Class Form24
 
             ' Written after the slot loop because the total is known only then. It sits on the
             ' same row as the "Sınıf" label, just above the grid.
-            Sheetapp.Cells(baslangic_toplam_satiri - 1, 4).Value = "Toplam Ders Saati : " & Me.Top
+            Sheetapp.Cells(baslangic_toplam_satiri - 1, 4).Value = "Toplam Ders Saati : " & ders_saati
             satir_kacinci = satir_kacinci + 5
 
             Sheetapp.Cells(satir_kacinci, 1).Value = "Kaşif ders programı"
@@ -294,7 +295,7 @@ Partial Public Class Form24
 
                 Sheetapp.Cells(satir_kacinci, 1).Value = "TOPLAM"
                 ' Uses the same hour count as the grid total above.
-                Sheetapp.Cells(satir_kacinci, 8).Value = Me.Top
+                Sheetapp.Cells(satir_kacinci, 8).Value = ders_saati
 
                 Sheetapp.Range(Sheetapp.Cells(satir_kacinci, 9), Sheetapp.Cells(satir_kacinci, 14)).Merge()
 
@@ -324,6 +325,12 @@ Partial Public Class Form24
 
         BeklePanel.Visible = False
         Sheetapp.Visible = True
+        Catch
+            BeklePanel.Visible = False
+            Sheetapp.DisplayAlerts = False
+            Sheetapp.Quit()
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class
