@@ -53,8 +53,8 @@ Partial Public Class Form24
         hi.Rows.Clear()
         hs.Rows.Clear()
         ' Only a 64-row hour table is split: four blocks of 16 rows. hi pairs row k with row k+16
-        ' and hs pairs row k+32 with row k+48. With any other count both grids stay empty, but the
-        ' loops below still read rows 0 to 15 of each.
+        ' and hs pairs row k+32 with row k+48. With any other count both grids stay empty, and the
+        ' loops below read only the rows that exist.
         If TABLO_SAATDataGridView.Rows.Count = 64 Then
             hi.Rows.Add(TABLO_SAATDataGridView.Rows(0).Cells(1).Value, TABLO_SAATDataGridView.Rows(16).Cells(1).Value)
             hi.Rows.Add(TABLO_SAATDataGridView.Rows(1).Cells(1).Value, TABLO_SAATDataGridView.Rows(17).Cells(1).Value)
@@ -98,7 +98,7 @@ Partial Public Class Form24
         Dim td As String
         ' The scan stops at the first used hour from the bottom, so blank hours in the middle
         ' still count. An empty cell trims to "" and matches neither form, so it counts as used.
-        For i = 15 To 0 Step -1
+        For i = Math.Min(15, hi.Rows.Count - 1) To 0 Step -1
             t = Trim(hi.Rows(i).Cells(0).Value)
             td = Trim(hi.Rows(i).Cells(1).Value)
             If (t = "00:00" Or t = ":") And (td = "00:00" Or td = ":") Then
@@ -107,7 +107,7 @@ Partial Public Class Form24
                 Exit For
             End If
         Next
-        For i = 15 To 0 Step -1
+        For i = Math.Min(15, hs.Rows.Count - 1) To 0 Step -1
             t = Trim(hs.Rows(i).Cells(0).Value)
             td = Trim(hs.Rows(i).Cells(1).Value)
             If (t = "00:00" Or t = ":") And (td = "00:00" Or td = ":") Then
