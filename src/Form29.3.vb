@@ -6,9 +6,9 @@ Partial Public Class Form29
 
     Function ogretmendersbul()
         Dim toplamogretmen As Integer = 1
-        ' File.Open with only a FileMode asks for read/write access and no sharing. It fails if
-        ' the file is missing, read-only or held open elsewhere.
-        Dim MySourceStream As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\common.prg", FileMode.Open))
+        ' File.Open asks for read access only and lets other programs keep the file open. It
+        ' fails if the file is missing.
+        Dim MySourceStream As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\common.prg", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
         Dim dosyaboyu As Integer
         Dim veri As Integer
         Dim teorikders, teorikdersid, teorikdersleri, teorikderslerisinifleri As String
