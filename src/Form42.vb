@@ -195,7 +195,8 @@ Public Class Form42
 
     ''' <summary>
     ''' Rollback for a failed restore. It copies yerel\Yedek\peryod.mdb back over data\peryod.mdb,
-    ''' then removes that safety copy. Errors in either step are swallowed.
+    ''' then removes that safety copy. If the copy back fails, the safety copy is kept and 0 is
+    ''' returned. An error in the removal is swallowed.
     ''' </summary>
     Public Function Kurtarma()
         Dim temel As String
@@ -205,6 +206,7 @@ Public Class Form42
         Try
             My.Computer.FileSystem.CopyFile(temel & "yerel\Yedek\peryod.mdb", temel & "data\peryod.mdb", True)
         Catch excep As Exception
+            Return 0
         End Try
 
         Try
