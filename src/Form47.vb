@@ -16,7 +16,7 @@ Public Class Form47
         'Fonksiyon Geriye Hata Kodunu Donduruyor, ID No Mesaj_ID'ye Yaziliyor
 
         Dim Bas As String
-        Dim Ard As String = "{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2},"
+        Dim Ard As String = "{""Credential"":{""Username"":""" & JsonKacis(Kullanici_Adi) & """,""Password"":""" & JsonKacis(Sifresi) & """,""ResellerID"":2},"
         Dim Son As String
         Dim Sonuc As String
         Dim Kod As String
@@ -24,11 +24,11 @@ Public Class Form47
 
         Son = ""
         For i = 0 To Mesaj_Adeti - 1
-            Son = Son & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & Mesajlar(i) & """},"
+            Son = Son & "{""Msisdn"":" & Numaralar(i) & ",""Name"":"""",""Surname"":"""",""CustomField1"":""[Mesaj1]:" & JsonKacis(Mesajlar(i)) & """},"
         Next
         Son = Son.Remove(Son.Length - 1)
         Son = """Sms"":{""ToMsisdns"":[" & Son & "],"
-        Bas = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & Gonderen_Adi & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & Gonderen_Adi & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
+        Bas = """ToGroups"":[],""IsCreateFromTeplate"":true,""SmsTitle"":""" & JsonKacis(Gonderen_Adi) & """,""SmsContent"":""[Mesaj1]"",""RequestGuid"":"""",""CanSendSmsToDuplicateMsisdn"":false,""SmsSendingType"":""ByNumber"",""SmsCoding"":""String"",""SenderName"":""" & JsonKacis(Gonderen_Adi) & """,""Route"":0,""ValidityPeriod"":0,""DataCoding"":""Default""}}"
 
         Dim oHTTP
         oHTTP = CreateObject("MSXML2.ServerXMLHTTP")
@@ -43,6 +43,11 @@ Public Class Form47
         Kod = Sonuc.Substring(BaslangicIndeksi, 3)
         Return Kod
 
+    End Function
+
+    Private Function JsonKacis(ByVal Deger As String) As String
+        If Deger Is Nothing Then Return ""
+        Return Deger.Replace("\", "\\").Replace("""", "\""")
     End Function
 
     Function Kod_Bul(Yazi As String)
@@ -184,7 +189,7 @@ Public Class Form47
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows.Count = 0 Or e.RowIndex < 0 Then Exit Sub
 
         If DataGridView1.CurrentRow.Cells(0).Value = False Then
             DataGridView1.CurrentRow.Cells(0).Value = True
@@ -320,6 +325,7 @@ Public Class Form47
         Dim Sorgu As DAO.QueryDef
 
         dbs = Engine.OpenDatabase(Dosya_Yolu, False, False, "MS Access;PWD=<DB_PASSWORD>")
+        Try
 
         For i = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(i).Cells(0).Value = True Then
@@ -367,7 +373,9 @@ Public Class Form47
             End If
         Next
 
-        dbs.Close()
+        Finally
+            dbs.Close()
+        End Try
         ExcelBekle.Visible = False
     End Sub
 
