@@ -119,7 +119,7 @@ Public Class Form49
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If DataGridView1.Rows.Count = 0 Then Exit Sub
+        If DataGridView1.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         Dim Sayi As Integer
         ' Label12 doubles as the count of checked rows. Its text must hold an integer before the
         ' first click, or this conversion throws.
@@ -214,8 +214,8 @@ Public Class Form49
         ' leading comma.
         SmssizOgretmenler = "-"
         For i = 0 To DataGridView1.Rows.Count - 1
-            ' A phone under 5 characters after trimming counts as missing for the warning only.
-            ' The collection loop further down takes any non-empty number.
+            ' A phone under 5 characters after trimming counts as missing, here and in the
+            ' collection loop further down.
             If (DataGridView1.Rows(i).Cells(0).Value = True) AndAlso (Len(Trim(DataGridView1.Rows(i).Cells(4).Value)) < 5) Then
                 If SmssizOgretmenler = "-" Then SmssizOgretmenler = DataGridView1.Rows(i).Cells(2).Value Else SmssizOgretmenler = SmssizOgretmenler & ", " & DataGridView1.Rows(i).Cells(2).Value
                 SmssizOgretmenSayisi = SmssizOgretmenSayisi + 1
@@ -285,8 +285,8 @@ Public Class Form49
         ' Checked rows with a phone are packed into the arrays from index 0, so array positions
         ' need not match grid rows.
         For i = 0 To DataGridView1.Rows.Count - 1
-            If (DataGridView1.Rows(i).Cells(0).Value = True) AndAlso (Len(Trim(DataGridView1.Rows(i).Cells(4).Value)) > 0) Then
-                Numara = Trim(DataGridView1.Rows(i).Cells(4).Value)
+            If (DataGridView1.Rows(i).Cells(0).Value = True) AndAlso (Len(Trim(DataGridView1.Rows(i).Cells(4).Value)) >= 5) Then
+                Numara = System.Text.RegularExpressions.Regex.Replace(Trim(DataGridView1.Rows(i).Cells(4).Value), "[^0-9]", "")
                 Mesaj1 = Trim(DataGridView1.Rows(i).Cells(5).Value)
                 Mesaj2 = Trim(DataGridView1.Rows(i).Cells(6).Value)
                 Numaralar(Aktif_Satirlar) = Numara

@@ -159,6 +159,8 @@ Public Class OnlineTests
         Using w As New Net.WebClient
             w.DownloadString(Sunucu & "sms_kredi_yukle?Username=sms" & Kod & "&Kredi=2")
         End Using
+        f49.DataGridView1.Rows(0).Cells(4).Value = "555 111 22 33"   ' a phone written with spaces goes as its digits
+        Raise(f49, "DataGridView1_CellClick", f49.DataGridView1, New DataGridViewCellEventArgs(0, -1))   ' a header click ticks no one off
         AnswerDialogs(DialogResult.Yes)
         f49.Button5.PerformClick()
         Assert.StartsWith("CEP TELEFONU UYGULAMA ADRESLERİ MESAJLARINIZ BASARIYLA GONDERILDI!", Texts.Last())
