@@ -118,7 +118,7 @@ Public Class Form6
     ''' and the row colours together.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        If Not DataGridView1.Rows.Count = 0 Then
+        If Not DataGridView1.Rows.Count = 0 AndAlso e.RowIndex >= 0 Then
             If DataGridView1.CurrentRow.Cells(0).Value = False Then
                 DataGridView1.CurrentRow.Cells(0).Value = True
                 DataGridView1.CurrentRow.Cells(0).Style.BackColor = SecAnaRenk
