@@ -53,10 +53,10 @@ Public Class Form9
             guncellenen_satir = secilen_satir
             ' Cell indexes here follow the column order built in ogretmenleri_listele.
             Form10.guncellenecek_id = DataGridView1.Rows(secilen_satir).Cells(0).Value
-            Form10.TextBox1.Text = DataGridView1.Rows(secilen_satir).Cells(5).Value
-            Form10.TextBox2.Text = DataGridView1.Rows(secilen_satir).Cells(6).Value
-            Form10.TextBox3.Text = DataGridView1.Rows(secilen_satir).Cells(7).Value
-            Form10.TextBox5.Text = DataGridView1.Rows(secilen_satir).Cells(8).Value
+            Form10.TextBox1.Text = Convert.ToString(DataGridView1.Rows(secilen_satir).Cells(5).Value)
+            Form10.TextBox2.Text = Convert.ToString(DataGridView1.Rows(secilen_satir).Cells(6).Value)
+            Form10.TextBox3.Text = Convert.ToString(DataGridView1.Rows(secilen_satir).Cells(7).Value)
+            Form10.TextBox5.Text = Convert.ToString(DataGridView1.Rows(secilen_satir).Cells(8).Value)
 
 
             If IsDBNull(DataGridView1.Rows(secilen_satir).Cells(3).Value) Then
