@@ -23,6 +23,7 @@ Partial Public Class Form19
         BeklePanel.Refresh()
 
         gelen_kuv_xl = CreateObject("Excel.Application")
+        Try
         gelen_kuv_bk = gelen_kuv_xl.Workbooks.Add
         gelen_kuv_ay = gelen_kuv_bk.Worksheets(1)
         gelen_kuv_xl.Columns("A").columnwidth = 32 ' A sütununun genişliğini ayarladım
@@ -136,6 +137,12 @@ Partial Public Class Form19
         ' The workbook is shown to the user unsaved, and the Excel instance stays open.
         gelen_kuv_xl.Visible = True
         gelen_kuv_xl.Range("A1:A1").Select()
+        Catch
+            BeklePanel.Visible = False
+            gelen_kuv_xl.DisplayAlerts = False
+            gelen_kuv_xl.Quit()
+            Throw
+        End Try
         GC.Collect()
 
 

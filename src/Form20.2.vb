@@ -38,6 +38,7 @@ Partial Public Class Form20
         Dim ExcelUygulamasi As Object
         Dim Kitap As Object
         Dim sayfa As Object
+        Try
         With DataGridView1
             ExcelUygulamasi = CreateObject("Excel.Application")
             Kitap = ExcelUygulamasi.Workbooks.Add
@@ -207,6 +208,14 @@ Partial Public Class Form20
         ExcelUygulamasi.Range(ExcelUygulamasi.Cells(1, 1), ExcelUygulamasi.Cells(1, 1)).Select() 'EN BAŞA DÖNSÜN!!!
         BeklePanel.Visible = False
         ExcelUygulamasi.Visible = True
+        Catch
+            BeklePanel.Visible = False
+            If ExcelUygulamasi IsNot Nothing Then
+                ExcelUygulamasi.DisplayAlerts = False
+                ExcelUygulamasi.Quit()
+            End If
+            Throw
+        End Try
         GC.Collect()
     End Sub
 End Class

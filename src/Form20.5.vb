@@ -49,6 +49,7 @@ Partial Public Class Form20
         Dim xgg As Object
         Dim xld As Object
         xgg = CreateObject("Excel.Application")
+        Try
         xld = xgg.Workbooks.Add
         Dim Ds1 As Object = xld.Worksheets(1)
 
@@ -379,6 +380,12 @@ Partial Public Class Form20
         BeklePanel.Visible = False
         ' The workbook is left open and unsaved in a visible Excel window for the user.
         xgg.Visible = True
+        Catch
+            BeklePanel.Visible = False
+            xgg.DisplayAlerts = False
+            xgg.Quit()
+            Throw
+        End Try
 
         GC.Collect()
 

@@ -21,6 +21,7 @@ Partial Public Class Form18
         BeklePanel.Visible = True
         BeklePanel.Refresh()
         Dim obje_uygulama As Object = CreateObject("Excel.Application")
+        Try
         Dim obje_kitap As Object = obje_uygulama.Workbooks.Add()
         Dim obje_kayit As Object = obje_kitap.Worksheets(1)
         obje_uygulama.Columns("A").columnwidth = 29
@@ -129,6 +130,12 @@ Partial Public Class Form18
         ' Excel stays open so the user can view or save the workbook.
         obje_uygulama.Visible = True
         obje_uygulama.Range("A1:A1").Select()
+        Catch
+            BeklePanel.Visible = False
+            obje_uygulama.DisplayAlerts = False
+            obje_uygulama.Quit()
+            Throw
+        End Try
         GC.Collect()
     End Sub
 
