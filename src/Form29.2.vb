@@ -11,9 +11,9 @@ Partial Public Class Form29
     ''' </summary>
     Public Function ogretmenidbul()
 
-        ' File.Open with only a mode asks for read-write access and no sharing. It fails if the
-        ' file is missing, read-only or held open elsewhere.
-        Using birr As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\teacher.prg", FileMode.Open))
+        ' File.Open asks for read access only and lets other programs keep the file open. It
+        ' fails if the file is missing.
+        Using birr As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\teacher.prg", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
             Dim i As Integer = 0
             Dim index As Integer = 0
             ' The Long length is narrowed to Integer here, so a file of 2 GB or more raises an
@@ -46,9 +46,7 @@ Partial Public Class Form29
 
         Dim sayac As Integer = 0
 
-        ' This second open works only because the first Using has already closed the unshared
-        ' stream.
-        Using birr As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\teacher.prg", FileMode.Open))
+        Using birr As BinaryReader = New BinaryReader(File.Open("C:\alfabe\Progmatic\01\teacher.prg", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
             Dim indexx As Integer = 0
             Dim lenn As Integer = birr.BaseStream.Length
             Dim a As String = ""

@@ -106,7 +106,7 @@ Partial Public Class Form29
     ''' </summary>
     Public Function dersdagilimbul()
 
-        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\lesson.prg", IO.FileMode.Open))
+        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\lesson.prg", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
             Dim i, max As Integer
             Dim dersid As String = ""
             Dim stsid As String
@@ -254,7 +254,7 @@ Partial Public Class Form29
     Function sinifidbul()
         Dim i As Integer = 0
 
-        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\clss.prg", IO.FileMode.Open))
+        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\clss.prg", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
             Dim max As Integer
             Dim sayac As Integer = 0
             max = file.BaseStream.Length
@@ -290,7 +290,7 @@ Partial Public Class Form29
     Function sinifdagilimbul()
         Dim id As Integer = 1
 
-        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\common.prg", IO.FileMode.Open))
+        Using file = New IO.BinaryReader(IO.File.Open("C:\alfabe\Progmatic\01\common.prg", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
 
             Dim sayac As Integer
             Dim stsid As Integer
