@@ -45,7 +45,7 @@ Public Class Form47
 
     End Function
 
-    Private Function JsonKacis(ByVal Deger As String) As String
+    Public Shared Function JsonKacis(ByVal Deger As String) As String
         If Deger Is Nothing Then Return ""
         Return Deger.Replace("\", "\\").Replace("""", "\""")
     End Function
@@ -656,7 +656,7 @@ Public Class Form47
         For i = 0 To DataGridView1.Rows.Count - 1
             If Trim(DataGridView1.Rows(i).Cells(2).Value) = kul_no Then
                 If Len(Trim(DataGridView1.Rows(i).Cells(7).Value)) > 5 Then
-                    Tel_No = Trim(DataGridView1.Rows(i).Cells(7).Value)
+                    Tel_No = System.Text.RegularExpressions.Regex.Replace(Trim(DataGridView1.Rows(i).Cells(7).Value), "[^0-9]", "")
                     Kayitli = True
                 Else
                     Kayitli = False
@@ -697,7 +697,7 @@ Public Class Form47
         oHTTP = CreateObject("MSXML2.ServerXMLHTTP")
         oHTTP.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         oHTTP.setRequestHeader("Content-Type", "application/json")
-        oHTTP.send("{""Credential"":{""Username"":""" & Kullanici_Adi & """,""Password"":""" & Sifresi & """,""ResellerID"":2}}")
+        oHTTP.send("{""Credential"":{""Username"":""" & JsonKacis(Kullanici_Adi) & """,""Password"":""" & JsonKacis(Sifresi) & """,""ResellerID"":2}}")
         kod = Kod_Bul(oHTTP.ResponseText)
 
         ReDim Numaralar(0)

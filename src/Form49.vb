@@ -32,22 +32,22 @@ Public Class Form49
         ' A2, A and B are joined into one JSON object. A2 opens the outer brace, A opens "Sms",
         ' and B closes both with "}}". Changing one piece means checking the braces in the other
         ' two.
-        A2 = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
+        A2 = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Kullanici_Adi) & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Sifresi) & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
         Dim A As String
         A = ""
         For x = 0 To Mesaj_Adeti - 1
             ' Numbers go in without quotes, so each entry must be digits only. Message text goes
-            ' between quotes as it stands, so a double quote or backslash in it breaks the JSON
-            ' body. Each recipient's own text travels in CustomField1 under the "[Mesaj1]" tag
-            ' that SmsContent below uses, so one request carries a different text per teacher.
-            A = A & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(x) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" + Mesajlar(x) & Chr(34) & "},"
+            ' between quotes with its double quotes and backslashes escaped. Each recipient's own
+            ' text travels in CustomField1 under the "[Mesaj1]" tag that SmsContent below uses, so
+            ' one request carries a different text per teacher.
+            A = A & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(x) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" + Form47.JsonKacis(Mesajlar(x)) & Chr(34) & "},"
         Next x
         ' This drops the comma after the last recipient. With Mesaj_Adeti at zero, A is empty and
         ' Remove(-1) throws.
         A = A.Remove(A.Length - 1)
         A = Chr(34) & "Sms" & Chr(34) & ":{" & Chr(34) & "ToMsisdns" & Chr(34) & ":[" & A & "],"
         Dim B As String
-        B = Chr(34) & "ToGroups" & Chr(34) & ":[]," & Chr(34) & "IsCreateFromTeplate" & Chr(34) & ":true," & Chr(34) & "SmsTitle" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "SmsContent" & Chr(34) & ":" & Chr(34) & "[Mesaj1]" & Chr(34) & "," & Chr(34) & "RequestGuid" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CanSendSmsToDuplicateMsisdn" & Chr(34) & ":false," & Chr(34) & "SmsSendingType" & Chr(34) & ":" & Chr(34) & "ByNumber" & Chr(34) & "," & Chr(34) & "SmsCoding" & Chr(34) & ":" & Chr(34) & "String" & Chr(34) & "," & Chr(34) & "SenderName" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "Route" & Chr(34) & ":0," & Chr(34) & "ValidityPeriod" & Chr(34) & ":0," & Chr(34) & "DataCoding" & Chr(34) & ":" & Chr(34) & "Default" & Chr(34) & "}}"
+        B = Chr(34) & "ToGroups" & Chr(34) & ":[]," & Chr(34) & "IsCreateFromTeplate" & Chr(34) & ":true," & Chr(34) & "SmsTitle" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Gonderen_Adi) & Chr(34) & "," & Chr(34) & "SmsContent" & Chr(34) & ":" & Chr(34) & "[Mesaj1]" & Chr(34) & "," & Chr(34) & "RequestGuid" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CanSendSmsToDuplicateMsisdn" & Chr(34) & ":false," & Chr(34) & "SmsSendingType" & Chr(34) & ":" & Chr(34) & "ByNumber" & Chr(34) & "," & Chr(34) & "SmsCoding" & Chr(34) & ":" & Chr(34) & "String" & Chr(34) & "," & Chr(34) & "SenderName" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Gonderen_Adi) & Chr(34) & "," & Chr(34) & "Route" & Chr(34) & ":0," & Chr(34) & "ValidityPeriod" & Chr(34) & ":0," & Chr(34) & "DataCoding" & Chr(34) & ":" & Chr(34) & "Default" & Chr(34) & "}}"
         XmlHttp = CreateObject("MSXML2.ServerXMLHTTP")
         XmlHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
         XmlHttp.setRequestHeader("Content-Type", "application/json")
@@ -78,16 +78,16 @@ Public Class Form49
         Dim DeleteMe As Integer
 
         Dim A2 As String
-        A2 = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Kullanici_Adi & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Sifresi & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
+        A2 = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Kullanici_Adi) & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Sifresi) & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
         Dim A As String
         A = ""
         For x = 0 To Mesaj_Adeti - 1
-            A = A & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(x) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" + Mesajlar2(x) & Chr(34) & "},"
+            A = A & "{" & Chr(34) & "Msisdn" & Chr(34) & ":" & Numaralar(x) & "," & Chr(34) & "Name" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "Surname" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CustomField1" & Chr(34) & ":" & Chr(34) & "[Mesaj1]:" + Form47.JsonKacis(Mesajlar2(x)) & Chr(34) & "},"
         Next x
         A = A.Remove(A.Length - 1)
         A = Chr(34) & "Sms" & Chr(34) & ":{" & Chr(34) & "ToMsisdns" & Chr(34) & ":[" & A & "],"
         Dim B As String
-        B = Chr(34) & "ToGroups" & Chr(34) & ":[]," & Chr(34) & "IsCreateFromTeplate" & Chr(34) & ":true," & Chr(34) & "SmsTitle" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "SmsContent" & Chr(34) & ":" & Chr(34) & "[Mesaj1]" & Chr(34) & "," & Chr(34) & "RequestGuid" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CanSendSmsToDuplicateMsisdn" & Chr(34) & ":false," & Chr(34) & "SmsSendingType" & Chr(34) & ":" & Chr(34) & "ByNumber" & Chr(34) & "," & Chr(34) & "SmsCoding" & Chr(34) & ":" & Chr(34) & "String" & Chr(34) & "," & Chr(34) & "SenderName" & Chr(34) & ":" & Chr(34) & Gonderen_Adi & Chr(34) & "," & Chr(34) & "Route" & Chr(34) & ":0," & Chr(34) & "ValidityPeriod" & Chr(34) & ":0," & Chr(34) & "DataCoding" & Chr(34) & ":" & Chr(34) & "Default" & Chr(34) & "}}"
+        B = Chr(34) & "ToGroups" & Chr(34) & ":[]," & Chr(34) & "IsCreateFromTeplate" & Chr(34) & ":true," & Chr(34) & "SmsTitle" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Gonderen_Adi) & Chr(34) & "," & Chr(34) & "SmsContent" & Chr(34) & ":" & Chr(34) & "[Mesaj1]" & Chr(34) & "," & Chr(34) & "RequestGuid" & Chr(34) & ":" & Chr(34) & "" & Chr(34) & "," & Chr(34) & "CanSendSmsToDuplicateMsisdn" & Chr(34) & ":false," & Chr(34) & "SmsSendingType" & Chr(34) & ":" & Chr(34) & "ByNumber" & Chr(34) & "," & Chr(34) & "SmsCoding" & Chr(34) & ":" & Chr(34) & "String" & Chr(34) & "," & Chr(34) & "SenderName" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Gonderen_Adi) & Chr(34) & "," & Chr(34) & "Route" & Chr(34) & ":0," & Chr(34) & "ValidityPeriod" & Chr(34) & ":0," & Chr(34) & "DataCoding" & Chr(34) & ":" & Chr(34) & "Default" & Chr(34) & "}}"
         XmlHttp = CreateObject("MSXML2.ServerXMLHTTP")
         XmlHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/SendInstantSms", False)
         XmlHttp.setRequestHeader("Content-Type", "application/json")
@@ -263,7 +263,7 @@ Public Class Form49
         XmlHttp = CreateObject("MSXML2.ServerXMLHTTP")
         XmlHttp.Open("POST", "https://api2.ekomesaj.com/json/syncreply/GetCredit", False)
         XmlHttp.setRequestHeader("Content-Type", "application/json")
-        XmlHttp.send("{" + Chr(34) + "Credential" + Chr(34) + ":{" + Chr(34) + "Username" + Chr(34) + ":" + Chr(34) + Kullanici_Adi + Chr(34) + "," + Chr(34) + "Password" + Chr(34) + ":" + Chr(34) + Sifresi + Chr(34) + "," + Chr(34) + "ResellerID" + Chr(34) + ":2}}")
+        XmlHttp.send("{" + Chr(34) + "Credential" + Chr(34) + ":{" + Chr(34) + "Username" + Chr(34) + ":" + Chr(34) + Form47.JsonKacis(Kullanici_Adi) + Chr(34) + "," + Chr(34) + "Password" + Chr(34) + ":" + Chr(34) + Form47.JsonKacis(Sifresi) + Chr(34) + "," + Chr(34) + "ResellerID" + Chr(34) + ":2}}")
         Dim Durum As String
         Durum = Kod_Bul(XmlHttp.ResponseText)
         If Durum <> "200" Then
