@@ -162,8 +162,8 @@ Partial Public Class Form20
 
     'check boxlar seçildi first grid..
     Private Sub DataGridView3_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        ' Without rows there is no current row to toggle.
-        If DataGridView3.Rows.Count = 0 Then
+        ' Without rows there is no current row to toggle, and a header click toggles nothing.
+        If DataGridView3.Rows.Count = 0 Or e.RowIndex < 0 Then
             Exit Sub
         End If
         ' The tick is toggled here by hand, and the colours follow the new state. A content click

@@ -134,7 +134,7 @@ Partial Public Class Form24
     ''' becomes ticked.
     ''' </summary>
     Private Sub DataGridView3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
-        If DataGridView3.Rows.Count = 0 Then Exit Sub
+        If DataGridView3.Rows.Count = 0 Or e.RowIndex < 0 Then Exit Sub
         If DataGridView3.CurrentRow.Cells(0).Value = False Then
             DataGridView3.CurrentRow.Cells(0).Value = True
             DataGridView3.CurrentRow.Cells(0).Style.BackColor = SecAnaRenk
