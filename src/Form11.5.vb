@@ -439,8 +439,8 @@ Partial Public Class Form11
         ' Each value is split into its digits and its other characters. Sayisal_Deger_A collects
         ' the digits and Sayisal_Deger_B the rest, and they are reset between the two passes.
         ' Digits are joined wherever they appear, so "1A2" gives 12.
-        Dim DeðerA As Char() = e.CellValue1.ToString().ToCharArray()
-        Dim DeðerB As Char() = e.CellValue2.ToString().ToCharArray()
+        Dim DeðerA As Char() = Convert.ToString(e.CellValue1).ToCharArray()
+        Dim DeðerB As Char() = Convert.ToString(e.CellValue2).ToCharArray()
         Dim Iki_Parçalý_A_Deger As String = ""
         Dim Iki_Parçalý_B_Deger As String = ""
         Dim Sayisal_A As Integer = 0
