@@ -81,9 +81,8 @@ Partial Public Class Form11
 
 
                 DataGridView1.Rows.Add(degerler, bulunan_ders_dagilimi, bulunan_ders_parcalanabilirlik, sinifid, bulunan_ders_adi, bulunan_ders_hds, hafta_no, ortak_sinif_tablo)
-                ' Every course id here must exist in TABLO_DERS. Otherwise bulunan_ders_hds stays
-                ' empty and cannot be added to the integer total.
-                hds_top = hds_top + bulunan_ders_hds
+                ' A course id missing from TABLO_DERS leaves bulunan_ders_hds empty, which counts as 0.
+                hds_top = hds_top + Val(bulunan_ders_hds)
 
             Next
         End If

@@ -79,13 +79,13 @@ Devam:
 
         ' veri2 is text and is converted to Integer implicitly here. A non-numeric value throws
         ' after the database update has already run.
-        hds_top = hds_top + veri2
-        hds_top2 = hds_top2 - veri2
+        hds_top = hds_top + Val(veri2)
+        hds_top2 = hds_top2 - Val(veri2)
         ' TOPLAM HDS is recomputed only from the rows now visible in DataGridView2. With a search
         ' active it covers the filtered rows only.
         If DataGridView2.Rows.Count > 0 Then
             For iii = 0 To DataGridView2.Rows.Count - 1
-                hds = hds + DataGridView2.Rows(iii).Cells(8).Value
+                hds = hds + Val(DataGridView2.Rows(iii).Cells(8).Value)
             Next
         End If
         Label5.Text = "TANIMLANAN HDS = " & hds_top
@@ -156,11 +156,11 @@ Devam:
                 Exit For
             End If
         Next
-        hds_top = hds_top - veri2
-        hds_top2 = hds_top2 + veri2
+        hds_top = hds_top - Val(veri2)
+        hds_top2 = hds_top2 + Val(veri2)
         If DataGridView2.Rows.Count > 0 Then
             For ii = 0 To DataGridView2.Rows.Count - 1
-                hds = hds + DataGridView2.Rows(ii).Cells(8).Value
+                hds = hds + Val(DataGridView2.Rows(ii).Cells(8).Value)
             Next
         End If
         Label5.Text = "TANIMLANAN HDS = " & hds_top
@@ -309,7 +309,7 @@ Devam:
                 ' found, and empty search text matches every row.
                 If InStr(1, Trim(LCase(DataGridView4.Rows(i).Cells(7).Value)), Trim(LCase(TextBox1.Text))) <> 0 Then
                     DataGridView2.Rows.Add(DataGridView4.Rows(i).Cells(0).Value, DataGridView4.Rows(i).Cells(1).Value, DataGridView4.Rows(i).Cells(2).Value, DataGridView4.Rows(i).Cells(3).Value, DataGridView4.Rows(i).Cells(4).Value, DataGridView4.Rows(i).Cells(5).Value, DataGridView4.Rows(i).Cells(6).Value, DataGridView4.Rows(i).Cells(7).Value, DataGridView4.Rows(i).Cells(8).Value, DataGridView4.Rows(i).Cells(9).Value, DataGridView4.Rows(i).Cells(10).Value, DataGridView4.Rows(i).Cells(11).Value, DataGridView4.Rows(i).Cells(12).Value, DataGridView4.Rows(i).Cells(13).Value, DataGridView4.Rows(i).Cells(14).Value)
-                    hds = hds + DataGridView4.Rows(i).Cells(8).Value
+                    hds = hds + Val(DataGridView4.Rows(i).Cells(8).Value)
                 End If
             Next
         End If
