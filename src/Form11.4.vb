@@ -468,6 +468,7 @@ Partial Public Class Form11
         ' data subfolder. If the working directory differs from the executable's folder, that is
         ' not next to the executable.
         DB = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Try
 
         Dim RS As DAO.Recordset
 
@@ -574,7 +575,9 @@ Partial Public Class Form11
             ATAMA_ID = ATAMA_ID + 1
         Next
 
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
 
 
 

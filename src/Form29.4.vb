@@ -89,6 +89,7 @@ Partial Public Class Form29
 
         Dim ENG As New DAO.DBEngine
         Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Try
         Dim RS As DAO.Recordset
         Dim a, c As Integer
         Dim dizi() As String
@@ -177,7 +178,9 @@ Partial Public Class Form29
             End If
         Next
         Form44.atama_yaz(DB, tabloatamatut)
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
     End Sub
 

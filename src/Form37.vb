@@ -313,6 +313,7 @@ Public Class Form37
 
         Dim ENG As New DAO.DBEngine
         Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Try
         Dim RS As DAO.Recordset = DB.OpenRecordset("OGRETMEN_HAFTALIK_DERS_PROGRAMI")
         Dim satir_no As Integer = 1
         For Each t As Integer In ogretmen_dolu.Keys.OrderBy(Function(x) x)
@@ -352,7 +353,9 @@ Public Class Form37
                 RS.Update(1, False)
             Next
         Next
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         Return 1
     End Function
 

@@ -521,6 +521,7 @@ Partial Public Class Form44
 
         Dim ENG As New DAO.DBEngine
         Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Try
         Dim RS As DAO.Recordset
         Dim a, c As Integer
         Dim dizi() As String
@@ -602,7 +603,9 @@ Partial Public Class Form44
             End If
         Next
         atama_yaz(DB, tabloatamatut)
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         MsgBox("          BİLGİLERİNİZ KAŞİF PROGRAMINIZA BAŞARIYLA AKTARILDI.", vbOKOnly, "İŞLEM BAŞARILI")
     End Sub
 

@@ -108,6 +108,7 @@ Public Class Form5
 
         Dim ENG As New DAO.DBEngine
         Dim DB As DAO.Database = ENG.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\data\peryod.mdb", False, False, "MS Access;PWD=YOUR_DB_PASSWORD")
+        Try
         Dim RS As DAO.Recordset = DB.OpenRecordset("TABLO_ATAMA")
         For Each sod As DataRow In sodlar.Rows
             For Each sure As Char In dagilim
@@ -124,7 +125,9 @@ Public Class Form5
                 ATAMA_ID = ATAMA_ID + 1
             Next
         Next
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         Return 1
     End Function
 End Class
