@@ -1,4 +1,4 @@
-' Assigning lessons (issue 8): Form11/Form12 lessons to classes, Form13 lessons to teachers, Form14/Form15
+' Assigning lessons: Form11/Form12 lessons to classes, Form13 lessons to teachers, Form14/Form15
 ' constraints, Form35 bulk delete.
 
 Public Class AssignTests

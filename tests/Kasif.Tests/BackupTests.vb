@@ -1,4 +1,4 @@
-' Backup (issue 13): Form41 opens Form42, which backs data\peryod.mdb up to a folder and restores it.
+' Backup: Form41 opens Form42, which backs data\peryod.mdb up to a folder and restores it.
 Imports System.IO
 
 Public Class BackupTests

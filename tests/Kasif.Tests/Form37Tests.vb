@@ -1,4 +1,4 @@
-' Building the timetable (issue 9): Form37, opened as Form1's Label9 opens it past the demo limit.
+' Building the timetable: Form37, opened as Form1's Label9 opens it past the demo limit.
 Imports System.IO
 Imports Mono.Data.Sqlite
 

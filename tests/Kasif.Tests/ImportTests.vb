@@ -1,4 +1,4 @@
-' Import from other programs (issue 12): the main menu's Label19 opens Form28, which opens Form44 (BILSA's HDP02.mdb)
+' Import from other programs: the main menu's Label19 opens Form28, which opens Form44 (BILSA's HDP02.mdb)
 ' and Form29 (Progmatic's .prg files); both read into their lists and transfer them into Kaşif's tables.
 Imports System.IO
 Imports Mono.Data.Sqlite

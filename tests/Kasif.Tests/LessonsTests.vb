@@ -1,4 +1,4 @@
-' Lessons (issue 5): Form4 lists and deletes, Form5 adds and edits, Form6 sets the open hours, Form38 colours.
+' Lessons: Form4 lists and deletes, Form5 adds and edits, Form6 sets the open hours, Form38 colours.
 
 Public Class LessonsTests
 

@@ -1,4 +1,4 @@
-' Online teacher accounts and SMS (issue 14): Form46, Form47, Form48, Form49, from behind the licence checks (Form16's
+' Online teacher accounts and SMS: Form46, Form47, Form48, Form49, from behind the licence checks (Form16's
 ' Button3 refuses with the licence stand-in, so each test sets Form46.okul_index_ksf and opens the forms as it would).
 ' They need the stand-in server at the "StandInServer" address (127.0.0.1:8765 here), which tests/run starts.
 ' The server keeps its accounts while it runs, so each test takes a school and user names of its own.

@@ -1,4 +1,4 @@
-' Reports (issue 10): Form16 the reports menu, Form18 lessons each teacher gives, Form19 lessons each class takes.
+' Reports: Form16 the reports menu, Form18 lessons each teacher gives, Form19 lessons each class takes.
 Imports System.IO
 
 Public Class ReportsTests

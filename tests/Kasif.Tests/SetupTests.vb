@@ -1,4 +1,4 @@
-' Classes and setup (issue 7): Form7 classes, Form2 setup information (TABLO_GUN), Form3 period times (TABLO_SAAT).
+' Classes and setup: Form7 classes, Form2 setup information (TABLO_GUN), Form3 period times (TABLO_SAAT).
 
 Public Class SetupTests
 

@@ -1,4 +1,4 @@
-' Teachers (issue 6): Form9 lists and deletes, Form10 adds and edits.
+' Teachers: Form9 lists and deletes, Form10 adds and edits.
 
 Public Class TeachersTests
 

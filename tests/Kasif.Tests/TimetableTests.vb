@@ -1,4 +1,4 @@
-' Weekly timetables (issue 11): Form20's letters to the teachers (print previews Form21/22/23 and their Excel twins),
+' Weekly timetables: Form20's letters to the teachers (print previews Form21/22/23 and their Excel twins),
 ' Form24's class timetables (Form25/36 and Excel), the master sheets Form26/27; all opened as Form16's buttons open
 ' them behind the licence gate.
 Imports System.IO
