@@ -439,24 +439,24 @@ Partial Public Class Form11
         ' Each value is split into its digits and its other characters. Sayisal_Deger_A collects
         ' the digits and Sayisal_Deger_B the rest, and they are reset between the two passes.
         ' Digits are joined wherever they appear, so "1A2" gives 12.
-        Dim DeðerA As Char() = Convert.ToString(e.CellValue1).ToCharArray()
-        Dim DeðerB As Char() = Convert.ToString(e.CellValue2).ToCharArray()
-        Dim Iki_Parçalý_A_Deger As String = ""
-        Dim Iki_Parçalý_B_Deger As String = ""
+        Dim DegerA As Char() = Convert.ToString(e.CellValue1).ToCharArray()
+        Dim DegerB As Char() = Convert.ToString(e.CellValue2).ToCharArray()
+        Dim Iki_Parcali_A_Deger As String = ""
+        Dim Iki_Parcali_B_Deger As String = ""
         Dim Sayisal_A As Integer = 0
         Dim Sayisal_B As Integer = 0
         Dim Sayisal_Deger_A As String = ""
         Dim Sayisal_Deger_B As String = ""
 
         Dim c As Char
-        For Each c In DeðerA
+        For Each c In DegerA
             If Char.IsDigit(c) Then
                 Sayisal_Deger_A &= c
             Else
                 Sayisal_Deger_B &= c
             End If
         Next
-        Iki_Parçalý_A_Deger = Sayisal_Deger_B
+        Iki_Parcali_A_Deger = Sayisal_Deger_B
         ' A value whose digits exceed the Integer range throws when converted here. A value with
         ' no digits counts as 0.
         If Not Sayisal_Deger_A = "" Then Sayisal_A = Sayisal_Deger_A
@@ -464,20 +464,20 @@ Partial Public Class Form11
         Sayisal_Deger_A = "" : Sayisal_Deger_B = ""
 
         Dim d As Char
-        For Each d In DeðerB
+        For Each d In DegerB
             If Char.IsDigit(d) Then
                 Sayisal_Deger_A &= d
             Else
                 Sayisal_Deger_B &= d
             End If
         Next
-        Iki_Parçalý_B_Deger = Sayisal_Deger_B
+        Iki_Parcali_B_Deger = Sayisal_Deger_B
         If Not Sayisal_Deger_A = "" Then Sayisal_B = Sayisal_Deger_A
 
         ' The numbers decide first, and the letters only break a tie. "10A" after "9B" gives 1.
         ' "9A" against "9B" compares "A" with "B" and gives -1.
         If Sayisal_A = Sayisal_B Then
-            e.SortResult = String.Compare(Iki_Parçalý_A_Deger, Iki_Parçalý_B_Deger)
+            e.SortResult = String.Compare(Iki_Parcali_A_Deger, Iki_Parcali_B_Deger)
         End If
         If Sayisal_A > Sayisal_B Then
             e.SortResult = 1
