@@ -26,7 +26,7 @@ Public Class Form49
         Dim Kodu As String
         Dim i As Integer
         Dim x As Integer
-        Dim DeleteMe As Integer
+        Dim Virgul_Yeri As Integer
 
         Dim A2 As String
         ' A2, A and B are joined into one JSON object. A2 opens the outer brace, A opens "Sms",
@@ -53,11 +53,11 @@ Public Class Form49
         XmlHttp.setRequestHeader("Content-Type", "application/json")
         XmlHttp.send(A2 & A & B)
         Sonuc = XmlHttp.ResponseText
-        DeleteMe = Sonuc.IndexOf(",")
+        Virgul_Yeri = Sonuc.IndexOf(",")
         ' Mesaj_ID is read from index 13 up to the first comma of the reply, so the reply must
         ' hold a fixed 13-character prefix before the ID. If the first comma falls before index
         ' 13, Substring throws.
-        Mesaj_ID = Sonuc.Substring(13, DeleteMe - 13)
+        Mesaj_ID = Sonuc.Substring(13, Virgul_Yeri - 13)
         ' The status code is the three characters six places past "Code". For a reply holding
         ' "Code":200, the offset skips Code, the quote and the colon and reads 200. If "Code" is
         ' absent, IndexOf gives -1 and the read starts at index 5.
@@ -75,7 +75,7 @@ Public Class Form49
         Dim Kodu As String
         Dim i As Integer
         Dim x As Integer
-        Dim DeleteMe As Integer
+        Dim Virgul_Yeri As Integer
 
         Dim A2 As String
         A2 = "{" & Chr(34) & "Credential" & Chr(34) & ":{" & Chr(34) & "Username" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Kullanici_Adi) & Chr(34) & "," & Chr(34) & "Password" & Chr(34) & ":" & Chr(34) & Form47.JsonKacis(Sifresi) & Chr(34) & "," & Chr(34) & "ResellerID" & Chr(34) & ":2},"
@@ -93,8 +93,8 @@ Public Class Form49
         XmlHttp.setRequestHeader("Content-Type", "application/json")
         XmlHttp.send(A2 & A & B)
         Sonuc = XmlHttp.ResponseText
-        DeleteMe = Sonuc.IndexOf(",")
-        Mesaj_ID = Sonuc.Substring(13, DeleteMe - 13)
+        Virgul_Yeri = Sonuc.IndexOf(",")
+        Mesaj_ID = Sonuc.Substring(13, Virgul_Yeri - 13)
         i = Sonuc.IndexOf("Code") + 6
         Kodu = Sonuc.Substring(i, 3)
         Return Kodu
