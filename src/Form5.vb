@@ -86,7 +86,7 @@ Public Class Form5
     End Sub
 
     ''' <summary>
-    ''' Dersin her SOD kaydinin TABLO_ATAMA bloklarini yeni dagilima gore Form11.4.vb'deki gibi yeniden yazar
+    ''' Dersin her SOD kaydinin TABLO_ATAMA bloklarini yeni dagilima gore Form11.DersAtama.vb'deki gibi yeniden yazar
     ''' (bolunebilir ya da birlesebilir ders 1 saatlik bloklara ayrilir); eski yerlestirmeler kalkar.
     ''' </summary>
     Function atamalari_yenile(ByVal ders_id As Integer, ByVal dagilim As String, ByVal parcala As Boolean)

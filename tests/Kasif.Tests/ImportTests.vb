@@ -55,7 +55,7 @@ Public Class ImportTests
         Return dosya
     End Function
 
-    ' A Progmatic record of n bytes: Int puts a 4-byte integer, Yazi a length byte and the text (Form29.4.vb's
+    ' A Progmatic record of n bytes: Int puts a 4-byte integer, Yazi a length byte and the text (Form29.KasifeAktarim.vb's
     ' structures).
     Private Class Kayit
         Public B() As Byte
